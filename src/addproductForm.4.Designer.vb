@@ -1,0 +1,67 @@
+Partial Class addproductForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents ProductIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductCompanyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductModelDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OtherDetailsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PurchaseDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SaleDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents VendorIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VenderInvoiceNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesInvoiceNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingSource3 As System.Windows.Forms.BindingSource
+    Friend WithEvents DbRalviNexDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents dgvProdDetails As System.Windows.Forms.DataGridView
+    Friend WithEvents WarrentyDataGridViewCheckBoxColumn3 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents WarrantyTypeDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantityDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents rbtnSerial2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnSerial As System.Windows.Forms.RadioButton
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PurchasePriceDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingSource6 As System.Windows.Forms.BindingSource
+    Friend WithEvents BindingSource5 As System.Windows.Forms.BindingSource
+    Friend WithEvents BindingSource4 As System.Windows.Forms.BindingSource
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents fldWrProdId As System.Windows.Forms.TextBox
+    Friend WithEvents fldWrPurchsDate As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents fldWrInvoiceId As System.Windows.Forms.TextBox
+    Friend WithEvents fldWrCustCont As System.Windows.Forms.TextBox
+    Friend WithEvents fldWrCustCity As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents fldWrCustName As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents fldWrDelDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents fldWrRcvdDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbtnStatNotSent As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnStatRecvd As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnStatDelvrd As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnStatSent As System.Windows.Forms.RadioButton
+    Friend WithEvents fldWrSaleDate As System.Windows.Forms.TextBox
+    Friend WithEvents fldWrVendor As System.Windows.Forms.ComboBox
+    Friend WithEvents dgvWrntyProd As System.Windows.Forms.DataGridView
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents chkRecvdDate As System.Windows.Forms.Label
+    Friend WithEvents chkDelDate As System.Windows.Forms.Label
+    Friend WithEvents chkSentDate As System.Windows.Forms.Label
+    Friend WithEvents btnUpdateWarranty As System.Windows.Forms.Button
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+
+End Class

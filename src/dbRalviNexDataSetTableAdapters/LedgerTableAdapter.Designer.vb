@@ -1,0 +1,15 @@
+Option Strict Off
+Option Explicit On
+
+Namespace dbRalviNexDataSetTableAdapters
+
+    Friend Class LedgerTableAdapter
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+    End Class
+
+End Namespace
