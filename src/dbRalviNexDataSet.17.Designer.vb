@@ -9,7 +9,7 @@ Partial Public Class dbRalviNexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddSaleInvoiceIDRow() As SaleInvoiceIDRow
+        Public Overloads Function AddSaleInvoiceIDRow() As SaleInvoiceIDRow
             Dim rowSaleInvoiceIDRow As SaleInvoiceIDRow = CType(Me.NewRow,SaleInvoiceIDRow)
             Dim columnValuesArray() As Object = New Object() {Nothing}
             rowSaleInvoiceIDRow.ItemArray = columnValuesArray

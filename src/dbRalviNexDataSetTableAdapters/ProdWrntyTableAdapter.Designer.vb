@@ -1,0 +1,233 @@
+Namespace dbRalviNexDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class ProdWrntyTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Private _transaction As Global.System.Data.OleDb.OleDbTransaction
+        
+        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.OleDb.OleDbCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Property Transaction() As Global.System.Data.OleDb.OleDbTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "ProdWrnty"
+            tableMapping.ColumnMappings.Add("ProductID", "ProductID")
+            tableMapping.ColumnMappings.Add("ProdBarcode", "ProdBarcode")
+            tableMapping.ColumnMappings.Add("ProductName", "ProductName")
+            tableMapping.ColumnMappings.Add("ProductCompany", "ProductCompany")
+            tableMapping.ColumnMappings.Add("ProductModel", "ProductModel")
+            tableMapping.ColumnMappings.Add("OtherDetails", "OtherDetails")
+            tableMapping.ColumnMappings.Add("SentDate", "SentDate")
+            tableMapping.ColumnMappings.Add("ReceivedDate", "ReceivedDate")
+            tableMapping.ColumnMappings.Add("DeliveredDate", "DeliveredDate")
+            tableMapping.ColumnMappings.Add("WarrantyStatus", "WarrantyStatus")
+            tableMapping.ColumnMappings.Add("PurchaseDate", "PurchaseDate")
+            tableMapping.ColumnMappings.Add("PurchasePrice", "PurchasePrice")
+            tableMapping.ColumnMappings.Add("Warranty", "Warranty")
+            tableMapping.ColumnMappings.Add("WarrantyType", "WarrantyType")
+            tableMapping.ColumnMappings.Add("InvoiceID", "InvoiceID")
+            tableMapping.ColumnMappings.Add("SaleDate", "SaleDate")
+            tableMapping.ColumnMappings.Add("SalePrice", "SalePrice")
+            tableMapping.ColumnMappings.Add("SerialNo", "SerialNo")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection.ConnectionString = Global.RalviNex.My.MySettings.Default.dbRalviNexConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT ProductDetails.ProductID, ProductDetails.ProdBarcode, "& _ 
+                "ProductDetails.ProductName, ProductDetails.ProductCompany, "& _ 
+                "ProductDetails.ProductModel, ProductDetails.OtherDetails, "& _ 
+                "FORMAT(Warranty.ClaimDate, 'dd/mm/yyyy') AS SentDate, "& _ 
+                "FORMAT(Warranty.RecievedDate, 'dd/mm/yyyy') AS ReceivedDate, "& _ 
+                "FORMAT(Warranty.DeliveredDate, 'dd/mm/yyyy') AS DeliveredDate, "& _ 
+                "Warranty.WarrantyStatus, FORMAT(Orders.PurchaseDate, 'dd/mm/yyyy') AS "& _ 
+                "PurchaseDate, Orders.PurchasePrice, Orders.Warranty, Orders.WarrantyType, "& _ 
+                "BridgeProductInvoice.InvoiceID, FORMAT(BridgeProductInvoice.SaleDate, "& _ 
+                "'dd/mm/yyyy') AS SaleDate, BridgeProductInvoice.SalePrice, Warranty.SerialNo "& _ 
+                "FROM (((Warranty INNER JOIN BridgeProductInvoice ON Warranty.BridgeID = "& _ 
+                "BridgeProductInvoice.BridgeID) INNER JOIN ProductDetails ON "& _ 
+                "Warranty.ProductID = ProductDetails.ProductID) INNER JOIN Orders ON "& _ 
+                "BridgeProductInvoice.OrderID = Orders.OrderID) ORDER BY Warranty.ClaimDate, "& _ 
+                "BridgeProductInvoice.BridgeID"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT ProductDetails.ProductID, ProductDetails.ProdBarcode, "& _ 
+                "ProductDetails.ProductName, ProductDetails.ProductCompany, "& _ 
+                "ProductDetails.ProductModel, ProductDetails.OtherDetails, "& _ 
+                "FORMAT(Warranty.ClaimDate, 'dd/mm/yyyy') AS SentDate, "& _ 
+                "FORMAT(Warranty.RecievedDate, 'dd/mm/yyyy') AS ReceivedDate, "& _ 
+                "FORMAT(Warranty.DeliveredDate, 'dd/mm/yyyy') AS DeliveredDate, "& _ 
+                "Warranty.WarrantyStatus, FORMAT(Orders.PurchaseDate, 'dd/mm/yyyy') AS "& _ 
+                "PurchaseDate, Orders.PurchasePrice, Orders.Warranty, Orders.WarrantyType, "& _ 
+                "BridgeProductInvoice.InvoiceID, FORMAT(BridgeProductInvoice.SaleDate, "& _ 
+                "'dd/mm/yyyy') AS SaleDate, BridgeProductInvoice.SalePrice, Warranty.SerialNo "& _ 
+                "FROM (((Warranty INNER JOIN BridgeProductInvoice ON Warranty.BridgeID = "& _ 
+                "BridgeProductInvoice.BridgeID) INNER JOIN ProductDetails ON "& _ 
+                "Warranty.ProductID = ProductDetails.ProductID) INNER JOIN Orders ON "& _ 
+                "BridgeProductInvoice.OrderID = Orders.OrderID) WHERE (Warranty.WarrantyStatus "& _ 
+                "= ?) ORDER BY Warranty.ClaimDate, BridgeProductInvoice.BridgeID"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("WarrantyStatus", Global.System.Data.OleDb.OleDbType.WChar, 255, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "WarrantyStatus", Global.System.Data.DataRowVersion.Current, false, Nothing))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As dbRalviNexDataSet.ProdWrntyDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByStatus(ByVal dataTable As dbRalviNexDataSet.ProdWrntyDataTable, ByVal WarrantyStatus As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (WarrantyStatus Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(WarrantyStatus,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+    
+End Namespace
