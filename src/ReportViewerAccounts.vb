@@ -57,7 +57,7 @@ Public Class ReportViewerAccounts
         reportTitle = "iPOS - Accounts Payable"
 
         ' Exports the table as last filled for the grid; it is not refilled here.
-        oExportReport.ExportToFile(Me.DbRalviNexDataSet.Payble, reportTitle, rdlcName, _
+        oExportReport.ExportReportToPdf(Me.DbRalviNexDataSet.Payble, reportTitle, rdlcName, _
          reportFormat, reportFilter, reportExt)
     End Sub
     Private Sub ExportReceiveableReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
@@ -67,7 +67,7 @@ Public Class ReportViewerAccounts
         reportTitle = "iPOS - Accounts Receiveable"
 
 
-        oExportReport.ExportToFile(Me.DbRalviNexDataSet.Recieveable, reportTitle, rdlcName, _
+        oExportReport.ExportReportToPdf(Me.DbRalviNexDataSet.Recieveable, reportTitle, rdlcName, _
          reportFormat, reportFilter, reportExt)
     End Sub
 

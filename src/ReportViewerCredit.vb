@@ -547,23 +547,23 @@ Public Class ReportViewerCredit
             Dim exportReportObjSales As New ExportReport
             If saleYearly = True Then
                 '.Net(salesview)
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SalesAndCredit, "iPOS - Cash Credit Yearly", "SalesReportYearly", "Excel", "MS Excel Worksheet", ".xls")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SalesAndCredit, "iPOS - Cash Credit Yearly", "SalesReportYearly", "Excel", "MS Excel Worksheet", ".xls")
 
             ElseIf saleMonthly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.CreditMonthly, "iPOS - Cash Credit Monthly", "SalesReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.CreditMonthly, "iPOS - Cash Credit Monthly", "SalesReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
 
             ElseIf saleDaily = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.CreditHourly, "iPOS - Cash Credit Daily", "SalesReportDaily", "Excel", "MS Excel Worksheet", ".xls")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.CreditHourly, "iPOS - Cash Credit Daily", "SalesReportDaily", "Excel", "MS Excel Worksheet", ".xls")
 
                 'invoice
             ElseIf saleInvYearly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Yearly", "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Yearly", "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
 
             ElseIf saleInvMonthly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Monthly", "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Monthly", "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
 
             ElseIf saleInvDaily = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "Excel", "MS Excel Worksheet", ".xls")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "Excel", "MS Excel Worksheet", ".xls")
             End If
         End If
     End Sub
@@ -575,23 +575,23 @@ Public Class ReportViewerCredit
             Dim exportReportObjSales As New ExportReport
             If saleYearly = True Then
                 '.Net(salesview)
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SalesAndCredit, "iPOS - Cash Credit Yearly", "SalesReportYearly", "Word", "MS Word Document", ".doc")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SalesAndCredit, "iPOS - Cash Credit Yearly", "SalesReportYearly", "Word", "MS Word Document", ".doc")
 
             ElseIf saleMonthly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.CreditMonthly, "iPOS - Cash Credit Monthly", "SalesReportMonthly", "Word", "MS Word Document", ".doc")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.CreditMonthly, "iPOS - Cash Credit Monthly", "SalesReportMonthly", "Word", "MS Word Document", ".doc")
 
             ElseIf saleDaily = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.CreditHourly, "iPOS - Cash Credit Daily", "SalesReportDaily", "Word", "MS Word Document", ".doc")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.CreditHourly, "iPOS - Cash Credit Daily", "SalesReportDaily", "Word", "MS Word Document", ".doc")
 
                 'invoice
             ElseIf saleInvYearly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Yearly", "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Yearly", "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
 
             ElseIf saleInvMonthly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Monthly", "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Monthly", "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
 
             ElseIf saleInvDaily = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "Word", "MS Word Document", ".doc")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "Word", "MS Word Document", ".doc")
             End If
         End If
     End Sub
@@ -603,23 +603,23 @@ Public Class ReportViewerCredit
             Dim exportReportObjSales As New ExportReport
             If saleYearly = True Then
                 '.Net(salesview)
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SalesAndCredit, "iPOS - Cash Credit Yearly", "SalesReportYearly", "PDF", "PDF Document", ".pdf")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SalesAndCredit, "iPOS - Cash Credit Yearly", "SalesReportYearly", "PDF", "PDF Document", ".pdf")
 
             ElseIf saleMonthly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.CreditMonthly, "iPOS - Cash Credit Monthly", "SalesReportMonthly", "PDF", "PDF Document", ".pdf")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.CreditMonthly, "iPOS - Cash Credit Monthly", "SalesReportMonthly", "PDF", "PDF Document", ".pdf")
 
             ElseIf saleDaily = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.CreditHourly, "iPOS - Cash Credit Daily", "SalesReportDaily", "PDF", "PDF Document", ".pdf")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.CreditHourly, "iPOS - Cash Credit Daily", "SalesReportDaily", "PDF", "PDF Document", ".pdf")
 
                 'invoice
             ElseIf saleInvYearly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Yearly", "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Yearly", "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
 
             ElseIf saleInvMonthly = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Monthly", "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, "iPOS - Cash Credit Invoices Monthly", "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
 
             ElseIf saleInvDaily = True Then
-                exportReportObjSales.ExportReport(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "PDF", "PDF Document", ".pdf")
+                exportReportObjSales.ExportReportToPdf(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "PDF", "PDF Document", ".pdf")
             End If
         End If
     End Sub

@@ -167,7 +167,7 @@ Public Class ReportViewerExpenses
 
         jnk = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.exportReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
+        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
     End Sub
 
     Private Sub btnToWord_Click(sender As System.Object, e As System.EventArgs) Handles btnToWord.Click
@@ -181,7 +181,7 @@ Public Class ReportViewerExpenses
 
         jnk = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.exportReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
+        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
     End Sub
 
     Private Sub btnToPdf_Click(sender As System.Object, e As System.EventArgs) Handles btnToPdf.Click
@@ -195,6 +195,6 @@ Public Class ReportViewerExpenses
 
         jnk = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.exportReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "PDF", "PDF Document", ".pdf")
+        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "PDF", "PDF Document", ".pdf")
     End Sub
 End Class

@@ -420,28 +420,28 @@ Public Class ReportViewerLedger
         Dim reportName As String
         Dim reportExporter As New ExportReport
         reportName = "iPOS - General Sale Ledger"
-        reportExporter.ExportReport(DbRalviNexDataSet.TempSaleLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
+        reportExporter.ExportReportToPdf(DbRalviNexDataSet.TempSaleLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
     End Sub
     Private Sub ExportPartySaleLedgerReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
         LoadSaleLedgerByDate()
         Dim reportName As String
         Dim reportExporter As New ExportReport
         reportName = "iPOS - Party Sale Ledger"
-        reportExporter.ExportReport(DbRalviNexDataSet.TempSaleLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
+        reportExporter.ExportReportToPdf(DbRalviNexDataSet.TempSaleLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
     End Sub
     Private Sub ExportGeneralPurchaseLedgerReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
         LoadPurchaseLedger()
         Dim reportName As String
         Dim reportExporter As New ExportReport
         reportName = "iPOS - General Purchase Ledger"
-        reportExporter.ExportReport(DbRalviNexDataSet.TempLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
+        reportExporter.ExportReportToPdf(DbRalviNexDataSet.TempLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
     End Sub
     Private Sub ExportPartyPurchaseLedgerReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
         LoadPurchaseLedgerByDate()
         Dim reportName As String
         Dim reportExporter As New ExportReport
         reportName = "iPOS - Party Purchase Ledger"
-        reportExporter.ExportReport(DbRalviNexDataSet.TempLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
+        reportExporter.ExportReportToPdf(DbRalviNexDataSet.TempLedger, reportName, rdlcName, reportFormat, reportFilter, reportExt)
     End Sub
 
     ''' <summary>

@@ -254,10 +254,10 @@ Public Class ReportViewerProfitLoss
 
         If comboBoxMonth.Text <> "" Then
             Dim reportTitle As String = "iPOS - Expenses Monthly"
-            printReport.ExportToExcel(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
+            printReport.ExportReportToPdf(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
         Else
             Dim reportTitle As String = "iPOS - Expenses Yearly"
-            printReport.ExportToExcel(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportYearly", "Excel", "MS Excel Worksheet", ".xls")
+            printReport.ExportReportToPdf(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportYearly", "Excel", "MS Excel Worksheet", ".xls")
         End If
 
     End Sub
@@ -271,10 +271,10 @@ Public Class ReportViewerProfitLoss
 
         If comboBoxMonth.Text <> "" Then
             Dim reportTitle As String = "iPOS - Expenses Monthly"
-            printReport.ExportToExcel(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportMonthly", "Word", "MS Word Document", ".doc")
+            printReport.ExportReportToPdf(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportMonthly", "Word", "MS Word Document", ".doc")
         Else
             Dim reportTitle As String = "iPOS - Expenses Yearly"
-            printReport.ExportToExcel(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportYearly", "Word", "MS Word Document", ".doc")
+            printReport.ExportReportToPdf(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportYearly", "Word", "MS Word Document", ".doc")
         End If
 
     End Sub
@@ -288,10 +288,10 @@ Public Class ReportViewerProfitLoss
 
         If comboBoxMonth.Text <> "" Then
             Dim reportTitle As String = "iPOS - Expenses Monthly"
-            printReport.ExportToExcel(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportMonthly", "PDF", "PDF Document", ".pdf")
+            printReport.ExportReportToPdf(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportMonthly", "PDF", "PDF Document", ".pdf")
         Else
             Dim reportTitle As String = "iPOS - Expenses Yearly"
-            printReport.ExportToExcel(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportYearly", "PDF", "PDF Document", ".pdf")
+            printReport.ExportReportToPdf(dbRalviNexDataSet.ProfitLoss, reportTitle, "ProfitLossReportYearly", "PDF", "PDF Document", ".pdf")
         End If
 
     End Sub

@@ -584,22 +584,22 @@ Public Class ReportViewerSales
             Dim obj As New ExportReport
             If saleYearly Then
                 Dim ReportName As String = "iPOS - Sales Yearly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesAndCredit, ReportName, "SalesReportYearly", "Excel", "MS Excel Worksheet", ".xls")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesAndCredit, ReportName, "SalesReportYearly", "Excel", "MS Excel Worksheet", ".xls")
             ElseIf saleMonthly Then
                 Dim ReportName As String = "iPOS - Sales Monthly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesMonthly, ReportName, "SalesReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesMonthly, ReportName, "SalesReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
             ElseIf saleDaily Then
                 Dim ReportName As String = "iPOS - Sales Daily"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesHourly, ReportName, "SalesReportDaily", "Excel", "MS Excel Worksheet", ".xls")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesHourly, ReportName, "SalesReportDaily", "Excel", "MS Excel Worksheet", ".xls")
             ElseIf saleInvYearly Then
                 Dim ReportName As String = "iPOS - Sales Invoices Yearly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
             ElseIf saleInvMonthly Then
                 Dim ReportName As String = "iPOS - Sales Invoices Monthly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Excel", "MS Excel Worksheet", ".xls")
             ElseIf saleInvDaily Then
                 Dim ReportName As String = "iPOS - Sales Invoices Daily"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "Excel", "MS Excel Worksheet", ".xls")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "Excel", "MS Excel Worksheet", ".xls")
             End If
         End If
     End Sub
@@ -611,22 +611,22 @@ Public Class ReportViewerSales
             Dim obj As New ExportReport
             If saleYearly Then
                 Dim ReportName As String = "iPOS - Sales Yearly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesAndCredit, ReportName, "SalesReportYearly", "Word", "MS Word Document", ".doc")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesAndCredit, ReportName, "SalesReportYearly", "Word", "MS Word Document", ".doc")
             ElseIf saleMonthly Then
                 Dim ReportName As String = "iPOS - Sales Monthly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesMonthly, ReportName, "SalesReportMonthly", "Word", "MS Word Document", ".doc")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesMonthly, ReportName, "SalesReportMonthly", "Word", "MS Word Document", ".doc")
             ElseIf saleDaily Then
                 Dim ReportName As String = "iPOS - Sales Daily"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesHourly, ReportName, "SalesReportDaily", "Word", "MS Word Document", ".doc")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesHourly, ReportName, "SalesReportDaily", "Word", "MS Word Document", ".doc")
             ElseIf saleInvYearly Then
                 Dim ReportName As String = "iPOS - Sales Invoices Yearly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
             ElseIf saleInvMonthly Then
                 Dim ReportName As String = "iPOS - Sales Invoices Monthly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "Word", "MS Word Document", ".doc")
             ElseIf saleInvDaily Then
                 Dim ReportName As String = "iPOS - Sales Invoices Daily"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "Word", "MS Word Document", ".doc")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "Word", "MS Word Document", ".doc")
             End If
         End If
     End Sub
@@ -638,22 +638,22 @@ Public Class ReportViewerSales
             Dim obj As New ExportReport
             If saleYearly Then
                 Dim ReportName As String = "iPOS - Sales Yearly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesAndCredit, ReportName, "SalesReportYearly", "PDF", "PDF Document", ".pdf")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesAndCredit, ReportName, "SalesReportYearly", "PDF", "PDF Document", ".pdf")
             ElseIf saleMonthly Then
                 Dim ReportName As String = "iPOS - Sales Monthly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesMonthly, ReportName, "SalesReportMonthly", "PDF", "PDF Document", ".pdf")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesMonthly, ReportName, "SalesReportMonthly", "PDF", "PDF Document", ".pdf")
             ElseIf saleDaily Then
                 Dim ReportName As String = "iPOS - Sales Daily"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SalesHourly, ReportName, "SalesReportDaily", "PDF", "PDF Document", ".pdf")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SalesHourly, ReportName, "SalesReportDaily", "PDF", "PDF Document", ".pdf")
             ElseIf saleInvYearly Then
                 Dim ReportName As String = "iPOS - Sales Invoices Yearly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
             ElseIf saleInvMonthly Then
                 Dim ReportName As String = "iPOS - Sales Invoices Monthly"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleInvoice, ReportName, "SalesInvoicesReport", "PDF", "PDF Document", ".pdf")
             ElseIf saleInvDaily Then
                 Dim ReportName As String = "iPOS - Sales Invoices Daily"
-                obj.ExportToFile(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "PDF", "PDF Document", ".pdf")
+                obj.ExportReportToPdf(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "PDF", "PDF Document", ".pdf")
             End If
         End If
     End Sub

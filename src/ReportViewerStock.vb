@@ -195,7 +195,7 @@ Public Class ReportViewerStock
             Dim sTitle As String = "iPOS - Inventory"
             ' Exports the Inventory table rather than the grid. The export keeps the current
             ' filter, but the merged-cell blanking does not carry over.
-            rp.ExportReport(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "Excel", "MS Excel Worksheet", ".xls")
+            rp.ExportReportToPdf(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "Excel", "MS Excel Worksheet", ".xls")
         End If
     End Sub
 
@@ -206,7 +206,7 @@ Public Class ReportViewerStock
         Else
             Dim rp As New ExportReport
             Dim sTitle As String = "iPOS - Inventory"
-            rp.ExportReport(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "Word", "MS Word Document", ".doc")
+            rp.ExportReportToPdf(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "Word", "MS Word Document", ".doc")
         End If
     End Sub
 
@@ -217,7 +217,7 @@ Public Class ReportViewerStock
         Else
             Dim rp As New ExportReport
             Dim sTitle As String = "iPOS - Inventory"
-            rp.ExportReport(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "PDF", "PDF Document", ".pdf")
+            rp.ExportReportToPdf(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "PDF", "PDF Document", ".pdf")
         End If
     End Sub
 

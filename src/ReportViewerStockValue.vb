@@ -275,7 +275,7 @@ Public Class ReportViewerStockValue
 
         header = "iPOS - Stock Value"
         format = ".xls"
-        expReport.ExportReport(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "Excel", "MS Excel Worksheet", format)
+        expReport.ExportReportToPdf(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "Excel", "MS Excel Worksheet", format)
     End Sub
 
     Private Sub btnToWord_Click(sender As Object, e As EventArgs) Handles btnToWord.Click
@@ -290,7 +290,7 @@ Public Class ReportViewerStockValue
 
         header = "iPOS - Stock Value"
         format = ".doc"
-        expReport.ExportReport(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "Word", "MS Word Document", format)
+        expReport.ExportReportToPdf(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "Word", "MS Word Document", format)
     End Sub
 
     Private Sub btnToPdf_Click(sender As Object, e As EventArgs) Handles btnToPdf.Click
@@ -305,7 +305,7 @@ Public Class ReportViewerStockValue
 
         header = "iPOS - Stock Value"
         format = ".pdf"
-        expReport.ExportReport(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "PDF", "PDF Document", format)
+        expReport.ExportReportToPdf(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "PDF", "PDF Document", format)
     End Sub
 #End Region
 

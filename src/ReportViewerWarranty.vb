@@ -105,7 +105,7 @@ Public Class ReportViewerWarranty
         Else
             Dim expRep As New ExportReport()
             Dim fName As String = "iPOS - Warranty"
-            expRep.ConvRepTo(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "Excel", "MS Excel Worksheet", ".xls")
+            expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "Excel", "MS Excel Worksheet", ".xls")
 
         End If
     End Sub
@@ -115,7 +115,7 @@ Public Class ReportViewerWarranty
         Else
             Dim expRep As New ExportReport()
             Dim fName As String = "iPOS - Warranty"
-            expRep.ConvRepTo(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "Word", "MS Word Document", ".doc")
+            expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "Word", "MS Word Document", ".doc")
 
         End If
     End Sub
@@ -126,7 +126,7 @@ Public Class ReportViewerWarranty
         Else
             Dim expRep As New ExportReport()
             Dim fName As String = "iPOS - Warranty"
-            expRep.ConvRepTo(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "PDF", "PDF Document", ".pdf")
+            expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "PDF", "PDF Document", ".pdf")
 
         End If
     End Sub

@@ -27,4 +27,34 @@ Public Class mainForm
         registerproduct.Select()
     End Sub
 
+    Private Sub btnInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInvoice.Click
+        invoiceForm.Show()
+        invoiceForm.Select()
+    End Sub
+
+    Private Sub btnPurchaseReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurchaseReturn.Click
+        PubVar.purchaseReturn = True
+        invoiceForm.Show()
+        invoiceForm.Select()
+    End Sub
+
+    Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
+        venderForm.Show()
+        venderForm.Select()
+    End Sub
+
+    Private Sub btnReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReports.Click
+        ReportMenu.Show()
+        ReportMenu.Select()
+    End Sub
+
+    Private Sub btnSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSettings.Click
+        Settings.Show()
+    End Sub
+
+    Private Sub btnInvoiceOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInvoiceOptions.Click
+        PubVar.setInvSize = True
+        Settings.Show()
+    End Sub
+
 End Class
