@@ -202,18 +202,24 @@ Public Class DateFilterTests
 
 End Class
 
-' The purchase ledger as ReportViewerLedger builds it into TempLedger, read back in date order.
+' The general purchase and sale ledgers as ReportViewerLedger builds them into TempLedger and
+' TempSaleLedger, read back in date order (entries were made out of date order).
 Public Class LedgerTests
 
     <Fact>
-    Sub PurchaseLedgerIsInDateOrder()
+    Sub LedgersAreInDateOrder()
         Shop()
         Dim form As New RalviNex.ReportViewerLedger()
-        form.GetType().GetMethod("LoadPurchaseLedger", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+        For Each load As String In {"LoadPurchaseLedger", "LoadSaleLedger"}
+            form.GetType().GetMethod(load, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+        Next
         form.Dispose()
         Dim t As New RalviNex.dbRalviNexDataSet.TempLedgerDataTable()
         Call New TempLedgerTableAdapter().Fill(t)
         Assert.Equal("01/06/2023 500|05/01/2024 2|10/01/2024 5000|01/02/2024 1600", Rows(t, "LedDate", "Debit"))
+        Dim s As New RalviNex.dbRalviNexDataSet.TempSaleLedgerDataTable()
+        Call New TempSaleLedgerTableAdapter().Fill(s)
+        Assert.Equal("31/12/2023 100 100|05/03/2024 40 40|06/03/2024 0 500|02/04/2024 20 20", Rows(s, "LedDate", "Debit", "Credit"))
     End Sub
 
 End Class
