@@ -153,6 +153,7 @@ Public Class ExportReport
             stream.Dispose()
         End Using
 
+        PubVar.listReportPath.Clear()
         PubVar.listReportPath.Add(filepath)
 
     End Sub

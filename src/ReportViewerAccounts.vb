@@ -61,7 +61,7 @@ Public Class ReportViewerAccounts
          reportFormat, reportFilter, reportExt)
     End Sub
     Private Sub ExportReceiveableReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
-        obReports.MakePayableAmountReport()
+        obReports.MakeReceivableAmountReport()
         Dim oExportReport As New ExportReport
         Dim reportTitle As String = Nothing
         reportTitle = "iPOS - Accounts Receiveable"
@@ -205,7 +205,7 @@ Public Class ReportViewerAccounts
              "Word", "MS Word Document", ".doc")
         ElseIf rbtnRecieveable.Checked Then
             PubVar.listReportPath.Clear()
-            obReports.MakePayableAmountReport()
+            obReports.MakeReceivableAmountReport()
             Dim oExportReport As New ExportReport
             Dim reportTitle As String = Nothing
             reportTitle = "iPOS - Accounts Receieveable"

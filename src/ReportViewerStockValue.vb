@@ -310,8 +310,8 @@ Public Class ReportViewerStockValue
 #End Region
 
     Private Sub comboBoxProduct_KeyDown(sender As Object, e As KeyEventArgs) Handles comboBoxProduct.KeyDown
-        ' Each key press first resyncs the company box to its typed text before navigation.
-        ChangeComboboxIndex(comboBoxCompany)
+        ' Each key press first resyncs the product box to its typed text before navigation.
+        ChangeComboboxIndex(comboBoxProduct)
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Right Then
             comboBoxCompany.Select()
 
@@ -321,7 +321,7 @@ Public Class ReportViewerStockValue
     End Sub
 
     Private Sub comboBoxBrand_KeyDown(sender As Object, e As KeyEventArgs) Handles comboBoxCompany.KeyDown
-        ChangeComboboxIndex(comboBoxProduct)
+        ChangeComboboxIndex(comboBoxCompany)
         If e.KeyCode = Keys.Left Then
             comboBoxProduct.Select()
 
