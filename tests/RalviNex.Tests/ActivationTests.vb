@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The activation job: registerproduct sends the typed key with its trial key to the licence service (the
 ' stand-in of stubs/Servers that ./test starts), which refuses it; the refusal is shown and nothing is stored.
 Public Class ActivationTests
@@ -16,7 +14,7 @@ Public Class ActivationTests
         form.Show()
         Assert.NotEqual("", form.Controls("txtTrialKey").Text)
         form.Controls("txtActivationKey").Text = "ABCD-1234-EFGH-5678"
-        Dim shown As String = ClickAndCloseMessageBox(CType(form.Controls("btnActivate"), Button))
+        Dim shown As String = ClickAndCloseMessageBoxes(CType(form.Controls("btnActivate"), Button))
         form.Dispose()
 
         Assert.Equal("Activation failed! The activation key is not valid for this trial key.", shown)
@@ -25,28 +23,5 @@ Public Class ActivationTests
         Call New RalviNex.IxrodorPOS().VerifyMe()
         Assert.True(RalviNex.PubVar.trialVersion)
     End Sub
-
-    ' Clicks the button and gives back the text of the message box the click shows, closing it from a
-    ' timer (a message box would block the test)
-    Private Function ClickAndCloseMessageBox(ByVal button As Button) As String
-        Dim shown As String = Nothing
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    If text IsNot Nothing Then
-                        shown = CStr(text.GetValue(f))
-                        timer.Stop()
-                        f.Close()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        button.PerformClick()
-        timer.Dispose()
-        Return shown
-    End Function
 
 End Class
