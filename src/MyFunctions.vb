@@ -79,8 +79,9 @@ Public Class MyFunctions
         Directory.CreateDirectory(folder)
 
         Dim file As String = folder & name & ".png"
-        Using copy As New Bitmap(logo)
-            copy.Save(file, Imaging.ImageFormat.Png)
+        'saved through a FileStream: GDI+ given a path would not map its backslashes (MONO_IOMAP)
+        Using copy As New Bitmap(logo), fs As New FileStream(file, FileMode.Create)
+            copy.Save(fs, Imaging.ImageFormat.Png)
         End Using
         Return file
     End Function
