@@ -50,12 +50,12 @@ Public Class MyFunctions
         Return s
     End Function
 
-    'True when at least one invoice has been saved
+    'True when at least one invoice (not a deposit) has been saved
     Function CheckInvoice() As Boolean
         Dim cnRalviNex As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
         cnRalviNex.Open()
 
-        Dim cmd As New OleDbCommand("SELECT COUNT(*) FROM SaleInvoice", cnRalviNex)
+        Dim cmd As New OleDbCommand("SELECT COUNT(*) FROM SaleInvoice WHERE IsDeposit = false", cnRalviNex)
         Dim count As Integer = CInt(cmd.ExecuteScalar())
         cnRalviNex.Close()
 

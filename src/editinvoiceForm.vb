@@ -257,7 +257,7 @@ Public Class editinvoiceForm
             bal = Convert.ToDouble(fldBalance.Text)
             If cash > 0 Then
                 SaveData(bal, cash)
-                PubVar.invVar = Convert.ToInt32(fldInvoiceNo.Text)
+                PubVar.invNumber = Convert.ToInt32(fldInvoiceNo.Text)
                 ReportViewer.Show()
             Else
                 MsgBox("Please enter correct Amount to continue!", MsgBoxStyle.Information, "Ixrodor - Point of Sale")

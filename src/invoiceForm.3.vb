@@ -239,7 +239,7 @@ Partial Public Class invoiceForm
                                         neededQty = Convert.ToInt32(r.Cells(8).Value) - qty
 
                                         'Loop for Other Orders
-                                        sql = "SELECT MIN(OrderID) AS MinOrderID FROM Orders WHERE ProductID = " & productID & " AND Quantity>0"
+                                        sql = "SELECT MIN(OrderID) AS MinOrderID FROM Orders WHERE ProductID = " & Convert.ToInt32(r.Cells(1).Value) & " AND Quantity>0"
                                         command.CommandText = sql
                                         reader = command.ExecuteReader
                                         While reader.Read
@@ -268,11 +268,11 @@ Partial Public Class invoiceForm
                                             ' instead of qty minus neededQty, and the flag is
                                             ' cleared.
                                             If isMatch Then
-                                                sql = "UPDATE Orders SET Quantity = " & neededQty & " WHERE ProductID = " & productID _
+                                                sql = "UPDATE Orders SET Quantity = " & neededQty & " WHERE ProductID = " & Convert.ToInt32(r.Cells(1).Value) _
                                                         & " AND OrderID = " & ordId
                                                 isMatch = False
                                             Else
-                                                sql = "UPDATE Orders SET Quantity = " & qty - neededQty & " WHERE ProductID = " & productID _
+                                                sql = "UPDATE Orders SET Quantity = " & qty - neededQty & " WHERE ProductID = " & Convert.ToInt32(r.Cells(1).Value) _
                                                         & " AND OrderID = " & ordId
                                             End If
                                             command.CommandText = sql
