@@ -18,12 +18,14 @@ Partial Public Class invoiceForm
                     con.Open()
 
                     ' Check if Product exists
-                    query = "SELECT ProductID FROM ProductDetails WHERE ProductID = ?"
+                    query = "SELECT ProductID FROM ProductDetails WHERE CStr(ProductID) = ? OR ProdBarcode = ? OR ProductID IN (SELECT ProductID FROM ProductIdentity WHERE SerialNo = ?)"
                     cmd.CommandText = query
                     cmd.Parameters.AddWithValue("?", prodId)
+                    cmd.Parameters.AddWithValue("?", prodId)
+                    cmd.Parameters.AddWithValue("?", prodId)
                     Dim dreader As OleDbDataReader = cmd.ExecuteReader
-                    ' The typed text must match an existing ProductID before the barcode and
-                    ' serial lookups run; otherwise the method stops here.
+                    ' The typed text must match an existing ProductID, barcode or serial before the
+                    ' barcode and serial lookups run; otherwise the method stops here.
                     If Not dreader.HasRows Then
                         MsgBox("Product does not exist!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
                         dreader.Close()
@@ -31,6 +33,8 @@ Partial Public Class invoiceForm
                         Exit Sub
                     End If
                     dreader.Close()
+                    cmd.Parameters.RemoveAt(2)
+                    cmd.Parameters.RemoveAt(1)
                     query = "select ProductID from ProductDetails where ProdBarcode = ?"
                     cmd.CommandText = query
                     ' The parameter added for the ProductID check is still attached, so the typed
