@@ -3,6 +3,7 @@ Imports System.Reflection
 ' The sale invoice (invoiceForm), its edit form and the invoice preview, on products and purchase orders
 ' written as addproductForm.InsertOrders writes them.
 Public Class SalesTests
+    Implements IDisposable
 
     ' Mouse (2): orders of 3 and 5, no serials. Keyboard (3): one order of 4. Laptop (1): serials SN1, SN2.
     Private Shared Sub Stock()
@@ -41,6 +42,12 @@ Public Class SalesTests
 
     ' Closes each message box shortly after it opens and counts it.
     Private Shared dismisser As Timer
+
+    ' Stops the closing after each test, so that it does not take another test's message boxes
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If dismisser IsNot Nothing Then dismisser.Dispose()
+        dismisser = Nothing
+    End Sub
 
     Private Shared Function DismissMessages() As List(Of String)
         Dim seen As New List(Of String)
