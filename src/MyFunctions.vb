@@ -94,4 +94,56 @@ Public Class MyFunctions
         Return code.ToString
     End Function
 
+    'Draw a barcode label: the caption (company name) on top, the bars of code (Code 128, drawn by ZXing.Net)
+    'in the given colour and height, then the code text when showCode is set, and the description below
+    Function createBarCodeWithDescription(ByVal caption As String, ByVal code As String, ByVal description As String, ByVal color As Color, ByVal height As Integer, ByVal showCode As Boolean) As Image
+        Dim writer As New ZXing.BarcodeWriter()
+        writer.Format = ZXing.BarcodeFormat.CODE_128
+        writer.Options = New ZXing.Common.EncodingOptions With {.Width = 180, .Height = height, .Margin = 0, .PureBarcode = True}
+        writer.Renderer = New ZXing.Rendering.BitmapRenderer With {.Foreground = color, .Background = Color.White}
+
+        Using bars As Bitmap = writer.Write(code)
+            Dim lines As New List(Of String)
+            If showCode Then
+                lines.Add(code)
+            End If
+            lines.Add(description)
+
+            Dim label As New Bitmap(Math.Max(bars.Width, 180) + 20, bars.Height + 22 + lines.Count * 16)
+            Using g As Graphics = Graphics.FromImage(label), captionFont As New Font("Arial", 9, FontStyle.Bold), textFont As New Font("Arial", 8), brush As New SolidBrush(color)
+                Dim centre As New StringFormat With {.Alignment = StringAlignment.Center}
+                g.Clear(Color.White)
+                g.DrawString(caption, captionFont, brush, New RectangleF(0, 2, label.Width, 18), centre)
+                g.DrawImage(bars, (label.Width - bars.Width) \ 2, 20)
+                For i As Integer = 0 To lines.Count - 1
+                    g.DrawString(lines(i), textFont, brush, New RectangleF(0, 22 + bars.Height + i * 16, label.Width, 16), centre)
+                Next
+            End Using
+            Return label
+        End Using
+    End Function
+
+    'Save a barcode label as <name>.png in the Temp folder and return the file's path for Barcode.imgs;
+    'the path is kept in PubVar.listBarcodePath so that the barcode form deletes the file when it closes
+    Function createBarcodeImage(ByVal label As Image, ByVal name As String) As String
+        Dim folder As String
+        If Debugger.IsAttached Then
+            folder = Path.GetDirectoryName(Application.ExecutablePath) & "\temp\"
+        Else
+            folder = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
+            folder = Path.Combine(folder, "Ixrodor IT Solution\Ixrodor Point of Sale\Temp\")
+        End If
+        Directory.CreateDirectory(folder)
+
+        For Each c As Char In Path.GetInvalidFileNameChars()
+            name = name.Replace(c, "_"c)
+        Next
+        Dim file As String = folder & "Barcode " & name & ".png"
+        label.Save(file, Imaging.ImageFormat.Png)
+        If Not PubVar.listBarcodePath.Contains(file) Then
+            PubVar.listBarcodePath.Add(file)
+        End If
+        Return file
+    End Function
+
 End Class

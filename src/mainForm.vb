@@ -57,4 +57,26 @@ Public Class mainForm
         Settings.Show()
     End Sub
 
+    Private Sub btnProducts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProducts.Click
+        addproductForm.Show()
+        addproductForm.Select()
+    End Sub
+
+    Private Sub btnSaleReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaleReturn.Click
+        PubVar.saleReturn = True
+        addproductForm.Show()
+        addproductForm.Select()
+    End Sub
+
+    Private Sub btnWarranty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWarranty.Click
+        PubVar.warrantyClaim = True
+        addproductForm.Show()
+        addproductForm.Select()
+    End Sub
+
+    Private Sub btnBarcode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBarcode.Click
+        BarCodePrintSearch.Show()
+        BarCodePrintSearch.Select()
+    End Sub
+
 End Class

@@ -30,7 +30,11 @@ Namespace Global.Microsoft.Reporting.WinForms
             grid.AllowUserToAddRows = False
             grid.AllowUserToDeleteRows = False
             grid.RowHeadersVisible = False
-            AddHandler grid.DataBindingComplete, Sub() grid.AutoResizeColumns()
+            ' Rows grow to fit image cells (byte-array columns show as pictures).
+            AddHandler grid.DataBindingComplete, Sub()
+                                                     grid.AutoResizeColumns()
+                                                     grid.AutoResizeRows()
+                                                 End Sub
             Controls.Add(grid)
             Controls.Add(header)
         End Sub
