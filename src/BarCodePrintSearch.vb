@@ -149,6 +149,7 @@ Public Class BarCodePrintSearch
         Me.PictureBox1.Image = New MyFunctions().createBarCodeWithDescription(New MyFunctions().GetCompanyName, "ID", "Serial No.", Color.Black, 50, False)
         Me.ProductIDTableAdapter1.Fill(Me.DbRalviNexDataSet.ProductID)
         If Me.comboBoxProdId.Items.Count > 0 Then
+            Me.comboBoxProdId.SelectedIndex = 0 'Mono's ComboBox does not select the first row a Fill brings
             Me.ProductDetails2TableAdapter.Fill(Me.DbRalviNexDataSet.ProductDetails2, Convert.ToInt32(Me.comboBoxProdId.Text))
         End If
         Me.comboBoxProdId.Select()

@@ -16,10 +16,10 @@ Public Class BarCodeRV
             da.SelectCommand = New OleDbCommand("SELECT PID, SerialNum, imgs FROM Barcode", conn)
             da.Fill(labels)
         End Using
-        labels.Columns.Add("Label", GetType(Byte()))
+        labels.Columns.Add("Label", GetType(Image))
         For Each r As DataRow In labels.Rows
             If File.Exists(r("imgs").ToString()) Then
-                r("Label") = File.ReadAllBytes(r("imgs").ToString())
+                r("Label") = Image.FromStream(New MemoryStream(File.ReadAllBytes(r("imgs").ToString())))
             End If
         Next
 
@@ -28,8 +28,8 @@ Public Class BarCodeRV
         ReportViewer1.RefreshReport()
     End Sub
 
-    'Activated as well as Load: generating again while the viewer is open shows the new labels
-    Private Sub BarCodeRV_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    'Load and Activated: generating again while the viewer is open shows the new labels
+    Private Sub BarCodeRV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, MyBase.Activated
         LoadLabels()
     End Sub
 

@@ -128,17 +128,17 @@ Public Class MyFunctions
     Function createBarcodeImage(ByVal label As Image, ByVal name As String) As String
         Dim folder As String
         If Debugger.IsAttached Then
-            folder = Path.GetDirectoryName(Application.ExecutablePath) & "\temp\"
+            folder = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "temp")
         Else
             folder = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
-            folder = Path.Combine(folder, "Ixrodor IT Solution\Ixrodor Point of Sale\Temp\")
+            folder = Path.Combine(folder, "Ixrodor IT Solution", "Ixrodor Point of Sale", "Temp")
         End If
         Directory.CreateDirectory(folder)
 
         For Each c As Char In Path.GetInvalidFileNameChars()
             name = name.Replace(c, "_"c)
         Next
-        Dim file As String = folder & "Barcode " & name & ".png"
+        Dim file As String = Path.Combine(folder, "Barcode " & name & ".png")
         label.Save(file, Imaging.ImageFormat.Png)
         If Not PubVar.listBarcodePath.Contains(file) Then
             PubVar.listBarcodePath.Add(file)

@@ -996,6 +996,12 @@ Partial Class addproductForm
         '
         Me.CustomersBindingSource.DataMember = "Customers"
         Me.CustomersBindingSource.DataSource = Me.DbRalviNexDataSet
+        'Under Mono a BindingSource does not resolve its DataMember through a parent BindingSource bound to
+        'the whole DataSet (its items become the DataSet's view descriptors), so the picker lists reach their
+        'tables from the DataSet itself, as the parent would
+        Me.BindingSource4.DataSource = Me.DbRalviNexDataSet
+        Me.BindingSource5.DataSource = Me.DbRalviNexDataSet
+        Me.BindingSource6.DataSource = Me.DbRalviNexDataSet
         '
         'CustomersTableAdapter
         '

@@ -1,6 +1,7 @@
 ' Stands in for the Microsoft.Reporting.WinForms.ReportViewer control (the WinForms report viewer): after
 ' RefreshReport it shows the report's name and parameters in a header and the rows of its first data source
 ' in a read-only grid. The properties the designers set are kept.
+Imports System.Data
 Imports System.Drawing
 Imports System.Linq
 Imports System.Windows.Forms
@@ -30,13 +31,23 @@ Namespace Global.Microsoft.Reporting.WinForms
             grid.AllowUserToAddRows = False
             grid.AllowUserToDeleteRows = False
             grid.RowHeadersVisible = False
-            ' Rows grow to fit image cells (byte-array columns show as pictures).
-            AddHandler grid.DataBindingComplete, Sub()
-                                                     grid.AutoResizeColumns()
-                                                     grid.AutoResizeRows()
-                                                 End Sub
+            AddHandler grid.DataBindingComplete, Sub() ShowImages()
             Controls.Add(grid)
             Controls.Add(header)
+        End Sub
+
+        ' Mono's grid makes text columns of image data: the report shows them as pictures, rows grown to fit.
+        Private Sub ShowImages()
+            Dim table As DataTable = TryCast(grid.DataSource, DataTable)
+            For Each c As DataGridViewColumn In grid.Columns.Cast(Of DataGridViewColumn)().ToList()
+                If table IsNot Nothing AndAlso table.Columns.Contains(c.DataPropertyName) AndAlso
+                        GetType(Image).IsAssignableFrom(table.Columns(c.DataPropertyName).DataType) Then
+                    grid.Columns.Insert(c.Index, New DataGridViewImageColumn With {.DataPropertyName = c.DataPropertyName, .HeaderText = c.HeaderText})
+                    grid.Columns.Remove(c)
+                End If
+            Next
+            grid.AutoResizeColumns()
+            grid.AutoResizeRows()
         End Sub
 
         Public Sub SetDisplayMode(mode As DisplayMode)
