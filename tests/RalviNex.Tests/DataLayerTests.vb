@@ -167,7 +167,7 @@ Public Class PseudoRowTests
 End Class
 
 ' Inventory (items in stock per product) and StockbyProduct (batches in stock, the stock value report).
-Public Class StockTests
+Public Class StockQuantityTests
 
     <Fact>
     Sub StockIsWhatPurchasesLeftAfterSales()
