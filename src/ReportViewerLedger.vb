@@ -222,7 +222,7 @@ Public Class ReportViewerLedger
             OleDb_Cmd1.CommandText = str_Sql
             OleDb_Cmd1.Parameters.Clear()
             OleDb_Cmd1.Parameters.AddWithValue("@CustomerID", Id)
-            OleDb_Cmd1.Parameters.Add("@StartDate", OleDb.OleDbType.Date).Value = fldStartDate.Value.AddDays(-1)
+            OleDb_Cmd1.Parameters.Add("@StartDate", OleDb.OleDbType.Date).Value = fldStartDate.Value.Date
             OleDb_Cmd1.Parameters.Add("@EndDate", OleDb.OleDbType.Date).Value = fldEndDate.Value.AddDays(1)
             OleDb_Dr = OleDb_Cmd1.ExecuteReader()
             Do While OleDb_Dr.Read()
@@ -362,7 +362,7 @@ Public Class ReportViewerLedger
             OleDb_Cmd1.CommandText = str_Sql
             OleDb_Cmd1.Parameters.Clear()
             OleDb_Cmd1.Parameters.AddWithValue("@VenderID", Id)
-            OleDb_Cmd1.Parameters.Add("@StartDate", OleDb.OleDbType.Date).Value = fldStartDate.Value.AddDays(-1)
+            OleDb_Cmd1.Parameters.Add("@StartDate", OleDb.OleDbType.Date).Value = fldStartDate.Value.Date
             OleDb_Cmd1.Parameters.Add("@EndDate", OleDb.OleDbType.Date).Value = fldEndDate.Value
             OleDb_Dr = OleDb_Cmd1.ExecuteReader()
             Do While OleDb_Dr.Read()

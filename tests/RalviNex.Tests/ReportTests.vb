@@ -1,6 +1,7 @@
 Imports System.Reflection
-
-' The report jobs: the accounts viewer as the report menu opens it, then the rules the viewers rest on
+' The report jobs: the accounts viewer as the report menu opens it, the sales viewer's month, a party's ledger
+' between two dates; then the rules the viewers rest on (Reports' temp tables, profit sums) and the print file
+' that each viewer opens.
 ' (Reports' temp tables, profit sums) and the print file that each viewer opens.
 Public Class ReportTests
 
@@ -36,6 +37,42 @@ Public Class ReportTests
             Assert.Equal(1, grid.RowCount)
             Assert.Equal("Bilal Traders", grid.Rows(0).Cells(1).Value)
             Assert.Equal("600.00", CType(Member(viewer, "lblAmount"), Label).Text)
+        Finally
+            viewer.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub SalesViewerMonthShowsItsDays()
+        SalesAndPurchases()
+        Dim viewer As New RalviNex.ReportViewerSales()
+        viewer.Show()
+        Try
+            CType(Member(viewer, "comboBoxMonth"), ComboBox).SelectedItem = "March"
+            Dim grid As DataGridView = Member(viewer, "dgvSales")
+            Assert.Equal(2, grid.RowCount)
+            Assert.Equal(600.0, Convert.ToDouble(grid.Rows(0).Cells(1).Value))
+            Assert.Equal(30.0, Convert.ToDouble(grid.Rows(1).Cells(2).Value))
+        Finally
+            viewer.Dispose()
+        End Try
+    End Sub
+
+    ' A party's ledger between two dates starts from the balance of its entries before the first date.
+    <Fact>
+    Sub PartyLedgerOpensWithTheBalanceBeforeItsFirstDate()
+        SalesAndPurchases()
+        Sql("INSERT INTO VendorInfo (CID, CompanyName) VALUES (1001, 'Acme Supply')")
+        Dim viewer As New RalviNex.ReportViewerLedger()
+        viewer.Show()
+        Try
+            CType(Member(viewer, "rbtnPurchaseLedger"), RadioButton).Checked = True
+            CType(Member(viewer, "ComboBox1"), ComboBox).SelectedValue = 1001
+            CType(Member(viewer, "fldStartDate"), DateTimePicker).Value = New Date(2026, 3, 2)
+            CType(Member(viewer, "fldEndDate"), DateTimePicker).Value = New Date(2026, 3, 31)
+            CType(Member(viewer, "btnShowLedger"), Button).PerformClick()
+            Assert.Equal(2000.0, Sql("SELECT Balance FROM TempLedger WHERE Narration = 'Opening Balance'"))
+            Assert.Equal(1500.0, Sql("SELECT Balance FROM TempLedger WHERE Narration = 'Paid'"))
         Finally
             viewer.Dispose()
         End Try
