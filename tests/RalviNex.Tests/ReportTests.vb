@@ -1,8 +1,8 @@
 Imports System.Reflection
+
 ' The report jobs: the accounts viewer as the report menu opens it, the sales viewer's month, a party's ledger
 ' between two dates; then the rules the viewers rest on (Reports' temp tables, profit sums) and the print file
 ' that each viewer opens.
-' (Reports' temp tables, profit sums) and the print file that each viewer opens.
 Public Class ReportTests
 
     Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
