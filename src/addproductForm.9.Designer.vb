@@ -996,12 +996,11 @@ Partial Class addproductForm
         '
         Me.CustomersBindingSource.DataMember = "Customers"
         Me.CustomersBindingSource.DataSource = Me.DbRalviNexDataSet
-        'Under Mono a BindingSource does not resolve its DataMember through a parent BindingSource bound to
-        'the whole DataSet (its items become the DataSet's view descriptors), so the picker lists reach their
-        'tables from the DataSet itself, as the parent would
-        Me.BindingSource4.DataSource = Me.DbRalviNexDataSet
-        Me.BindingSource5.DataSource = Me.DbRalviNexDataSet
-        Me.BindingSource6.DataSource = Me.DbRalviNexDataSet
+        'Under Mono a BindingSource drops its DataMember when its DataSource is set to a BindingSource that is
+        'still initializing (part 2 sets DataMember, then DataSource), so the picker lists name their tables again
+        Me.BindingSource4.DataMember = "ProductName"
+        Me.BindingSource5.DataMember = "ProductCompany"
+        Me.BindingSource6.DataMember = "ProductModels"
         '
         'CustomersTableAdapter
         '
