@@ -325,13 +325,14 @@ Partial Public Class addproductForm
                     recvDate = reader.Item("RecievedDate").ToString()
                     delDate = reader.Item("DeliveredDate").ToString()
                     wrntyStat = reader.Item("WarrantyStatus").ToString()
+                    ' Mono's DateTimePicker reads Text only in its own format, so the dates are set as Value.
                     ' Only the date texts survive these three blocks. Each Else calls
                     ' DisableDateFields, so any field enabled in an earlier block is disabled
                     ' again, and the final enabled state comes from the status block below.
                     If sentDate <> "" And recvDate = "" And delDate = "" Then
                         DefaultDate()
                         DisableDateFields()
-                        fldWrClaimDate.Text = sentDate
+                        fldWrClaimDate.Value = CDate(sentDate)
                         fldWrRcvdDate.Enabled = True
                     Else
                         DisableDateFields()
@@ -339,8 +340,8 @@ Partial Public Class addproductForm
                     If sentDate <> "" And recvDate <> "" And delDate = "" Then
                         DefaultDate()
                         DisableDateFields()
-                        fldWrClaimDate.Text = sentDate
-                        fldWrRcvdDate.Text = recvDate
+                        fldWrClaimDate.Value = CDate(sentDate)
+                        fldWrRcvdDate.Value = CDate(recvDate)
                         fldWrDelDate.Enabled = True
                     Else
                         DisableDateFields()
@@ -348,9 +349,9 @@ Partial Public Class addproductForm
                     If sentDate <> "" And recvDate <> "" And delDate <> "" Then
                         DefaultDate()
                         DisableDateFields()
-                        fldWrClaimDate.Text = sentDate
-                        fldWrRcvdDate.Text = recvDate
-                        fldWrDelDate.Text = delDate
+                        fldWrClaimDate.Value = CDate(sentDate)
+                        fldWrRcvdDate.Value = CDate(recvDate)
+                        fldWrDelDate.Value = CDate(delDate)
                     Else
                         DisableDateFields()
                     End If

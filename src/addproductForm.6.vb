@@ -372,10 +372,11 @@ Partial Public Class addproductForm
             OrderID = cmd.ExecuteScalar()
 
             If rbtnSerial.Checked = True Then
-                ' Writes one ProductIdentity row per entry in sec, each linked to the new OrderID.
+                ' Writes one ProductIdentity row per entry in sec, each linked to the new OrderID and, like the
+                ' order, to the product of comboBoxProdID in return mode.
                 ' An empty sec writes none.
                 For i = 0 To sec.Length - 1
-                    strSql = "INSERT INTO ProductIdentity (ProductID, OrderID, SerialNo) VALUES (" & prodID & ", " & OrderID & ", ?)"
+                    strSql = "INSERT INTO ProductIdentity (ProductID, OrderID, SerialNo) VALUES (" & If(comboBoxProdMode.SelectedIndex = 1, Convert.ToInt32(comboBoxProdID.Text), prodID) & ", " & OrderID & ", ?)"
                     cmd = New OleDbCommand(strSql, con)
                     cmd.Parameters.AddWithValue("?", sec(i).ToString)
                     cmd.ExecuteNonQuery()
