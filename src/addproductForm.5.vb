@@ -479,6 +479,8 @@ Partial Public Class addproductForm
                         gv.ClearSelection()
                         gvRowIndex = row.Index
                         row.Selected = True
+                        ' SelectProduct reads the grid's current row, so the match is made current.
+                        gv.CurrentCell = row.Cells(0)
                         gvRowIndex2 = 0
                         gv.FirstDisplayedScrollingRowIndex = gvRowIndex
                         prodPresent = True
