@@ -715,4 +715,10 @@ Public Class ReportViewerLedger
             fldStartDate.Select()
         End If
     End Sub
+    ' The views rename the bound columns after binding; Mono's grid rebinds only when its DataSource is set.
+    Private Sub dgvLedger_ColumnDataPropertyNameChanged(sender As Object, e As DataGridViewColumnEventArgs) Handles dgvLedger.ColumnDataPropertyNameChanged
+        Dim source As Object = dgvLedger.DataSource
+        dgvLedger.DataSource = Nothing
+        dgvLedger.DataSource = source
+    End Sub
 End Class

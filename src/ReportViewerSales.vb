@@ -724,4 +724,10 @@ Public Class ReportViewerSales
 
 #End Region
 
+    ' The views rename the bound columns after binding; Mono's grid rebinds only when its DataSource is set.
+    Private Sub dgvSales_ColumnDataPropertyNameChanged(sender As Object, e As DataGridViewColumnEventArgs) Handles dgvSales.ColumnDataPropertyNameChanged
+        Dim source As Object = dgvSales.DataSource
+        dgvSales.DataSource = Nothing
+        dgvSales.DataSource = source
+    End Sub
 End Class
