@@ -1,12 +1,18 @@
 Imports System.Reflection
 
 ' The report jobs: the accounts viewer as the report menu opens it, the sales viewer's month, a party's ledger
-' between two dates; then the rules the viewers rest on (Reports' temp tables, profit sums) and the print file
+' between two dates, the credit report, expenses by year, stock value behind the report login, warranty claims by
+' status, the general ledgers; then the rules the viewers rest on (Reports' temp tables, profit sums) and the print file
 ' that each viewer opens.
 Public Class ReportTests
 
     Private Shared Function Member(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(target, Nothing)
+    End Function
+
+    Private Shared Function Opened(ByVal name As String) As Form
+        Application.DoEvents()
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = name AndAlso Not f.IsDisposed)
     End Function
 
     ' A credit sale of 600 to a registered customer, a cash sale paid in full, and a purchase of 2000
@@ -135,6 +141,119 @@ Public Class ReportTests
         For Each f In Directory.GetFiles(temp, "test - *")
             File.Delete(f)
         Next
+    End Sub
+
+    ' The credit report takes registered customers only: March's invoice list, then March's totals by day.
+    <Fact>
+    Sub CreditViewerShowsRegisteredCustomersMonth()
+        SalesAndPurchases()
+        Dim viewer As New RalviNex.ReportViewerCredit()
+        viewer.Show()
+        Try
+            Dim grid As DataGridView = Member(viewer, "dgvSales")
+            CType(Member(viewer, "comboBoxMonth"), ComboBox).SelectedItem = "March"
+            Assert.Equal(1, grid.RowCount)
+            Assert.Equal(1, Convert.ToInt32(grid.Rows(0).Cells(0).Value))
+            Assert.Equal("Bilal Traders", grid.Rows(0).Cells(2).Value)
+
+            CType(Member(viewer, "rbtnSales"), RadioButton).Checked = True
+            Assert.Equal(1, grid.RowCount)
+            Assert.Equal("05", grid.Rows(0).Cells(0).Value)
+            Assert.Equal(600.0, Convert.ToDouble(grid.Rows(0).Cells(4).Value))
+        Finally
+            viewer.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ExpensesViewerTotalsTheChosenYear()
+        SalesAndPurchases()
+        Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Rent', '2025-01-01 09:00:00', 350)")
+        Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Power', '2025-02-03 09:00:00', 75.5)")
+        Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Rent', '2026-01-01 09:00:00', 400)")
+        Dim viewer As New RalviNex.ReportViewerExpenses()
+        viewer.Show()
+        Try
+            Dim year As ComboBox = Member(viewer, "comboBoxYear")
+            year.SelectedIndex = year.FindStringExact("2025")
+            Assert.Equal(2, CType(Member(viewer, "dgvExpenses"), DataGridView).RowCount)
+            Assert.Equal("425.50", CType(Member(viewer, "lblAmount"), Label).Text)
+        Finally
+            viewer.Dispose()
+        End Try
+    End Sub
+
+    ' Stock value opens from the report menu only after the report login; a wrong password keeps it shut.
+    <Fact>
+    Sub StockValueOpensBehindTheReportLogin()
+        SalesAndPurchases()
+        Sql("INSERT INTO ProductDetails (ProductID, ProductName, ProductCompany, ProductModel) VALUES (1, 'Laptop', 'Dell', 'X1')")
+        Dim menu As New RalviNex.ReportMenu()
+        menu.Show()
+        Try
+            CType(Member(menu, "btnStockValue"), Button).PerformClick()
+            Dim login As Form = Opened("LoginReport")
+            Member(login, "txtLoginID").Text = "admin"
+            Member(login, "txtPassword").Text = "wrong"
+            Assert.Equal("Invalid Login ID or Password!", ClickAndCloseMessageBoxes(Member(login, "btnLogin")))
+            Assert.Null(Opened("ReportViewerStockValue"))
+
+            Member(login, "txtPassword").Text = "admin"
+            CType(Member(login, "btnLogin"), Button).PerformClick()
+            Dim viewer As Form = Opened("ReportViewerStockValue")
+            Assert.Equal(1, CType(Member(viewer, "dgvInventory"), DataGridView).RowCount)
+            Assert.Equal("2,000.00", CType(Member(viewer, "lblAmount"), Label).Text)
+        Finally
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Dispose()
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Sub WarrantyViewerListsClaimsByStatus()
+        SalesAndPurchases()
+        Sql("INSERT INTO ProductDetails (ProductID, ProductName, ProductCompany, ProductModel) VALUES (1, 'Laptop', 'Dell', 'X1')")
+        Sql("INSERT INTO Warranty (ProductID, BridgeID, ClaimDate, WarrantyStatus, Quantity) VALUES (1, 1, '2026-03-10 10:00:00', 'Sent', 1)")
+        Sql("INSERT INTO Warranty (ProductID, BridgeID, ClaimDate, RecievedDate, WarrantyStatus, Quantity) VALUES (1, 1, '2026-03-11 10:00:00', '2026-03-20 10:00:00', 'Received', 1)")
+        Dim viewer As New RalviNex.ReportViewerWarranty()
+        viewer.Show()
+        Try
+            Dim grid As DataGridView = Member(viewer, "dgvInventory")
+            Dim status As ComboBox = Member(viewer, "comboBoxWrntyStat")
+            Assert.Equal(2, grid.RowCount)
+            status.SelectedItem = "Received"
+            Assert.Equal(1, grid.RowCount)
+            Assert.Equal("Received", grid.Rows(0).Cells(1).Value)
+            status.SelectedItem = "View all"
+            Assert.Equal(2, grid.RowCount)
+        Finally
+            viewer.Dispose()
+        End Try
+    End Sub
+
+    ' The general ledgers: every sale invoice, then every vendor ledger entry, each under its party.
+    <Fact>
+    Sub LedgerViewerShowsGeneralSaleThenPurchaseLedger()
+        SalesAndPurchases()
+        Sql("INSERT INTO VendorInfo (CID, CompanyName) VALUES (1001, 'Acme Supply')")
+        Dim viewer As New RalviNex.ReportViewerLedger()
+        viewer.Show()
+        Try
+            Dim grid As DataGridView = Member(viewer, "dgvLedger")
+            CType(Member(viewer, "rbtnSaleLedger"), RadioButton).Checked = True
+            Assert.Equal(2, grid.RowCount)
+            Assert.Equal(2001, Convert.ToInt32(grid.Rows(0).Cells(0).Value))
+            Assert.Equal("Walkin Ali", grid.Rows(1).Cells(1).Value)
+
+            CType(Member(viewer, "rbtnPurchaseLedger"), RadioButton).Checked = True
+            Assert.Equal(2, grid.RowCount)
+            Assert.Equal(1001, Convert.ToInt32(grid.Rows(0).Cells(0).Value))
+            Assert.Equal("Acme Supply", grid.Rows(1).Cells(1).Value)
+            Assert.Equal(500.0, Sql("SELECT Credit FROM TempLedger WHERE Narration = 'Paid'"))
+        Finally
+            viewer.Dispose()
+        End Try
     End Sub
 
 End Class
