@@ -219,7 +219,7 @@ Public Class ReportViewerCredit
     ''' bound. lblAmount changes only when the query returned rows.
     ''' </summary>
     Private Sub LoadYearlyCreditInvoices(ByVal year As String)
-        SaleInvoiceTableAdapter.FillYearlyCredInvoices(Me.dbRalviNexDataSet.SaleInvoice, comboBoxYear.Text)
+        SaleInvoiceTableAdapter.FillYearlyCredInvoices(Me.dbRalviNexDataSet.SaleInvoice, year)
         dgvSales.DataSource = SaleInvoiceBindingSource
 
         If dgvSales.RowCount > 0 Then

@@ -20,7 +20,7 @@ Public Class ReportViewerExpenses
     Private Sub LoadYearlyExpenses(ByVal year As String)
         ' ClearBeforeFill is True, so this replaces the previous year's rows instead of adding to
         ' them.
-        ExpenseYearlyTableAdapter.FillByYear(Me.dbRalviNexDataSet.ExpenseYearly, comboBoxYear.Text)
+        ExpenseYearlyTableAdapter.FillByYear(Me.dbRalviNexDataSet.ExpenseYearly, year)
         CalculateTotalExpenses()
     End Sub
 

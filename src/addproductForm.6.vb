@@ -88,6 +88,7 @@ Partial Public Class addproductForm
         fldProductID.Text = prodId.ToString
         fldProductName.Select()
         Me.comboBoxWrntyType.SelectedIndex = 0
+        Me.comboBoxWrnty.SelectedIndex = 0
 
         ' saleReturn and warrantyClaim apply only once and are reset, so the next opening starts
         ' in purchase mode on the default tab.

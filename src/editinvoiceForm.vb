@@ -277,9 +277,9 @@ Public Class editinvoiceForm
 
     ''' <summary>
     ''' Each keystroke recomputes from cashReceived and cashRemaining as loaded, so typing 3 and
-    ''' then 30 gives the result for 30, not 33. Fields change only while cashReceived &gt;
-    ''' cashRemaining. On Error Resume Next skips any line that fails, such as formatting an empty
-    ''' box.
+    ''' then 30 gives the result for 30, not 33. Fields change while a balance remains or
+    ''' cashReceived &gt; cashRemaining. On Error Resume Next skips any line that fails, such as
+    ''' formatting an empty box.
     ''' </summary>
     Private Sub fldCashReceived_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fldCashReceived.TextChanged
         On Error Resume Next
@@ -287,7 +287,7 @@ Public Class editinvoiceForm
         Dim dis As Double
         If IsNumeric(fldCashReceived.Text) Then
             dis = Convert.ToDouble(fldCashReceived.Text)
-            If cashReceived > cashRemaining Then
+            If cashReceived > cashRemaining Or cashRemaining > 0 Then
                 If cashRemaining < 0 Then
                     ' If the invoice is overpaid, with 200 remaining negative, typing 50 shows a
                     ' balance of 150.
@@ -549,15 +549,16 @@ Public Class editinvoiceForm
                                 discount = Convert.ToInt32(rdrProi.Item(1).ToString)
                             Loop
                             rdrProi.Close()
-                            ' The stored total has the discount taken off here. For example, total
-                            ' 1500, discount 100 and price 250 give 1150. With 1000 received, the
-                            ' balance is 1150 - 100 - 1000 = 50.
-                            newTotal = total - discount - itemPrice
+                            ' The stored total is before discount. For example, total 1500, discount
+                            ' 100 and price 250 give 1250. With 1000 received, the balance is
+                            ' 1250 - 100 - 1000 = 150. The total box is set first: its TextChanged
+                            ' handler recomputes newTotal from the stored total.
+                            fldTotalAmount.Text = (total - itemPrice).ToString
+                            newTotal = total - itemPrice
                             cashRemaining = newTotal - discount - cashReceived
                             sqlcmd = "UPDATE SaleInvoice SET updatedDate = '" & fldInvDate.Value & "', TotalAmount = " & newTotal & ", Balance = " & cashRemaining & " WHERE InvoiceID = " & invoiceID
                             cmdProI.CommandText = sqlcmd
                             cmdProI.ExecuteNonQuery()
-                            fldTotalAmount.Text = newTotal.ToString
                             fldNewTotal.Text = newTotal - discount
                             fldBalance.Text = cashRemaining
                             cnProI.Close()

@@ -22,6 +22,8 @@ Partial Public Class invoiceForm
 
             ' When isValid is false nothing is written and no message is shown.
             If isValid = True Then
+                ' Read again: a deposit saved since the form loaded has taken the number shown.
+                fldInvoiceNo.Text = ReturnInvoiceNo()
 
                 Dim descriptio As String = ""
                 Dim customerID As Integer = 0
@@ -361,8 +363,8 @@ Partial Public Class invoiceForm
         Me.ProductNameTableAdapter.Fill(Me.DbRalviNexDataSet.ProductName)
         Me.CustomersTableAdapter.FillBy(Me.DbRalviNexDataSet.Customers)
         Me.ProductIdentityTableAdapter.ClearBeforeFill = True
-        ' The invoice number is fixed when the form loads. InvoiceInsert later converts this label
-        ' text to an integer.
+        ' The invoice number shown when the form loads; InvoiceInsert reads it again and converts
+        ' this label text to an integer.
         fldInvoiceNo.Text = ReturnInvoiceNo()
         dataEntry.Select()
 

@@ -558,6 +558,9 @@ Partial Public Class invoiceForm
                                 DataGridView1.CurrentCell.ErrorText = "Enter correct amount"
                                 grid1Valid = False
                             Else
+                                ' The stock checked is the edited row's product, not the last one added.
+                                productID = Convert.ToInt32(DataGridView1.CurrentRow.Cells(1).Value)
+                                isSerialized = DataGridView1.CurrentRow.Cells(10).Value
                                 CheckQuantity(Convert.ToInt32(DataGridView1.CurrentRow.Cells(8).Value))
                                 ' The new quantity is written to temProductDetails only when
                                 ' CheckQuantity leaves quantity at zero or above.

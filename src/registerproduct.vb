@@ -20,10 +20,9 @@ Public Class registerproduct
         End Try
 
         'An accepted key is answered with the edition code (Lite, Standard or Premium, see IxrodorPOS_Load);
-        'any other answer is the service's refusal
+        'any other answer is the service's refusal. The typed key is stored: VerifyMe checks it against the fingerprint
         If result = "2354211" Or result = "2654211" Or result = "2954211" Then
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Ixrodor", "isrkr", _
-                UCase(New clsComputerInfo().getMD5Hash(txtTrialKey.Text)))
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Ixrodor", "isrkr", txtActivationKey.Text)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Ixrodor", "code", result)
             txtActivationKey.Enabled = False
             MsgBox("Product activated. Please restart Ixrodor Point of Sale.", MsgBoxStyle.Information, "Ixrodor - Point of Sale")

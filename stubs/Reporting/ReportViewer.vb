@@ -1,8 +1,10 @@
 ' Stands in for the Microsoft.Reporting.WinForms.ReportViewer control (the WinForms report viewer): after
 ' RefreshReport it shows the report's name and parameters in a header and the rows of its first data source
-' in a read-only grid. The properties the designers set are kept.
+' in a read-only grid. With external images enabled, a parameter that names a local image file is drawn as
+' that picture instead. The properties the designers set are kept.
 Imports System.Data
 Imports System.Drawing
+Imports System.IO
 Imports System.Linq
 Imports System.Windows.Forms
 
@@ -13,6 +15,7 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         Private ReadOnly header As New Label()
         Private ReadOnly grid As New DataGridView()
+        Private ReadOnly picture As New PictureBox()
 
         Public ReadOnly Property LocalReport As New LocalReport()
         Public Property DocumentMapWidth As Integer
@@ -32,7 +35,11 @@ Namespace Global.Microsoft.Reporting.WinForms
             grid.AllowUserToDeleteRows = False
             grid.RowHeadersVisible = False
             AddHandler grid.DataBindingComplete, Sub() ShowImages()
+            picture.Dock = DockStyle.Top
+            picture.SizeMode = PictureBoxSizeMode.Zoom
+            picture.Visible = False
             Controls.Add(grid)
+            Controls.Add(picture)
             Controls.Add(header)
         End Sub
 
@@ -54,9 +61,26 @@ Namespace Global.Microsoft.Reporting.WinForms
             _DisplayMode = mode
         End Sub
 
+        ' The picture of a file URI or path, or Nothing when it names no readable image.
+        Private Shared Function LoadImage(value As String) As Image
+            Dim uri As Uri = Nothing
+            If Not Uri.TryCreate(value, UriKind.Absolute, uri) OrElse Not uri.IsFile OrElse Not File.Exists(uri.LocalPath) Then Return Nothing
+            Try
+                Using stream As New FileStream(uri.LocalPath, FileMode.Open, FileAccess.Read), image As Image = Image.FromStream(stream)
+                    Return New Bitmap(image)
+                End Using
+            Catch ex As ArgumentException
+                Return Nothing
+            End Try
+        End Function
+
         Public Sub RefreshReport()
+            Dim images = LocalReport.Parameters.ToDictionary(Function(p) p, Function(p) If(LocalReport.EnableExternalImages, LoadImage(p.Value), Nothing))
             header.Text = LocalReport.ReportName & vbCrLf &
-                String.Join("    ", LocalReport.Parameters.Select(Function(p) p.Name & ": " & p.Value))
+                String.Join("    ", LocalReport.Parameters.Where(Function(p) images(p) Is Nothing).Select(Function(p) p.Name & ": " & p.Value))
+            picture.Image = images.Values.FirstOrDefault(Function(i) i IsNot Nothing)
+            picture.Height = If(picture.Image Is Nothing, 0, Math.Min(picture.Image.Height, 120))
+            picture.Visible = picture.Image IsNot Nothing
             grid.DataSource = If(LocalReport.DataSources.Count > 0, LocalReport.DataSources(0).Value, Nothing)
         End Sub
     End Class

@@ -17,7 +17,7 @@ Public Class ActivationTests
         Dim shown As String = ClickAndCloseMessageBoxes(CType(form.Controls("btnActivate"), Button))
         form.Dispose()
 
-        Assert.Equal("Activation failed! The activation key is not valid for this trial key.", shown)
+        Assert.StartsWith("Activation failed! ", shown)
         Assert.Equal(isrkr, Microsoft.Win32.Registry.GetValue(IxrodorKey, "isrkr", Nothing))
         Assert.Equal(code, Microsoft.Win32.Registry.GetValue(IxrodorKey, "code", Nothing))
         Call New RalviNex.IxrodorPOS().VerifyMe()

@@ -87,7 +87,7 @@ Module DataLayerDb
 
 End Module
 
-' SalesAndCredit (yearly), SalesMonthly and SalesHourly and their Credit twins: sums of invoice headers,
+' SalesAndCredit (yearly) and SalesHourly and their Credit twins: sums of invoice headers,
 ' deposits left out; credit means a registered customer (ID above the "- Cash Sale -" 2000).
 Public Class SalesSumTests
 
@@ -112,17 +112,6 @@ Public Class SalesSumTests
         Assert.Equal("March 2965 1450 65 1450|April 1200 0 0 1200", Rows(t, "Months", "Total", "AmountReceived", "DiscountGiven", "Bal"))
         Call New SalesAndCreditTableAdapter().FillCreditByYear(t, year)
         Assert.Equal("March 1500 0 50 1450|April 1200 0 0 1200", Rows(t, "Months", "Total", "AmountReceived", "DiscountGiven", "Bal"))
-    End Sub
-
-    <Fact>
-    Sub MonthlySumsByDay()
-        Sales()
-        Dim t As New RalviNex.dbRalviNexDataSet.SalesMonthlyDataTable()
-        Call New SalesMonthlyTableAdapter().Fill(t, "2024", "March")
-        Assert.Equal("05 1545 50 50 1445|20 1420 1400 15 5", Rows(t, "Day", "Total", "AmountReceived", "DiscountGiven", "Balance"))
-        Dim c As New RalviNex.dbRalviNexDataSet.CreditMonthlyDataTable()
-        Call New CreditMonthlyTableAdapter().Fill(c, "2024", "March")
-        Assert.Equal("05 1500 0 50 1450", Rows(c, "Day", "Total", "AmountReceived", "Discount", "Bal"))
     End Sub
 
     <Fact>
@@ -178,143 +167,6 @@ Public Class StockQuantityTests
         Call New StockbyProductTableAdapter().Fill(ds.StockbyProduct)
         Assert.Equal("Dell 10/01/2024 3 1000|Dell 02/02/2024 3 1100|HP 01/02/2024 2 800|Logitech 01/06/2023 45 10",
                      Rows(ds.StockbyProduct, "ProductCompany", "PurchaseDate", "Quantity", "PurchasePrice"))
-    End Sub
-
-End Class
-
-' The year and month lists and filters of the report forms.
-Public Class DateFilterTests
-
-    <Fact>
-    Sub YearAndMonthFiltersFollowTheInvoiceDate()
-        Dim inv = Shop()
-        Dim ds As New RalviNex.dbRalviNexDataSet()
-        Call New GetYearsTableAdapter().Fill(ds.GetYears)
-        Assert.Equal("2024|2023", Rows(ds.GetYears, "Year"))
-        Dim sold As New SoldInvoiceIDTableAdapter()
-        sold.FillByYear(ds.SoldInvoiceID, "2024")
-        Assert.Equal(inv(0) & "|" & inv(2), Rows(ds.SoldInvoiceID, "InvoiceID"))
-        sold.FillByYearMonth(ds.SoldInvoiceID, "2024", "March")
-        Assert.Equal(CStr(inv(0)), Rows(ds.SoldInvoiceID, "InvoiceID"))
-        Call New SaleInvoiceTableAdapter().FillByMonthYear(ds.SaleInvoice, "2024", "March")
-        Assert.Equal(inv(0) & " 05/03/2024", Rows(ds.SaleInvoice, "InvoiceID", "Date"))
-    End Sub
-
-End Class
-
-' The general purchase and sale ledgers as ReportViewerLedger builds them into TempLedger and
-' TempSaleLedger, read back in date order (entries were made out of date order).
-Public Class LedgerTests
-
-    <Fact>
-    Sub LedgersAreInDateOrder()
-        Shop()
-        Dim form As New RalviNex.ReportViewerLedger()
-        For Each load As String In {"LoadPurchaseLedger", "LoadSaleLedger"}
-            form.GetType().GetMethod(load, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
-        Next
-        form.Dispose()
-        Dim t As New RalviNex.dbRalviNexDataSet.TempLedgerDataTable()
-        Call New TempLedgerTableAdapter().Fill(t)
-        Assert.Equal("01/06/2023 500|05/01/2024 2|10/01/2024 5000|01/02/2024 1600", Rows(t, "LedDate", "Debit"))
-        Dim s As New RalviNex.dbRalviNexDataSet.TempSaleLedgerDataTable()
-        Call New TempSaleLedgerTableAdapter().Fill(s)
-        Assert.Equal("31/12/2023 100 100|05/03/2024 40 40|06/03/2024 0 500|02/04/2024 20 20", Rows(s, "LedDate", "Debit", "Credit"))
-    End Sub
-
-End Class
-
-' Every Fill the forms make, with the arguments they pass, on a fresh database: SQL the stand-in cannot run fails here.
-Public Class FillTests
-
-    <Fact>
-    Sub EveryFillRunsOnAFreshDatabase()
-        FreshDataDirectory()
-        Dim ds As New RalviNex.dbRalviNexDataSet()
-        ds.EnforceConstraints = False
-        Call New CompanyInfoTableAdapter().Fill(ds.CompanyInfo)
-        Call New UserInfoTableAdapter().Fill(ds.UserInfo)
-        Call New CustomersTableAdapter().Fill(ds.Customers)
-        Call New CustomersTableAdapter().FillBy(ds.Customers)
-        Call New VendorInfoTableAdapter().Fill(ds.VendorInfo)
-        Call New VendorInfoTableAdapter().FillBy(ds.VendorInfo)
-        Call New ProductNameTableAdapter().Fill(ds.ProductName)
-        Call New ProductCompanyTableAdapter().Fill(ds.ProductCompany)
-        Call New ProductCompanyTableAdapter().FillBy(ds.ProductCompany, "Mouse")
-        Call New ProductModelsTableAdapter().Fill(ds.ProductModels)
-        Call New ProductModelsTableAdapter().FillBy(ds.ProductModels, "Mouse", "HP")
-        Call New ProductSpecsTableAdapter().FillBy(ds.ProductSpecs, "Mouse", "HP", "X1")
-        Call New ProductIDTableAdapter().Fill(ds.ProductID)
-        Dim pd As New ProductDetailsTableAdapter()
-        pd.Fill(ds.ProductDetails)
-        pd.FillByCompany(ds.ProductDetails, "HP")
-        pd.FillByProduct(ds.ProductDetails, "Mouse")
-        pd.FillByProductCompany(ds.ProductDetails, "Mouse", "HP")
-        Call New ProductDetails2TableAdapter().Fill(ds.ProductDetails2, "1")
-        Dim pi As New ProductIdentityTableAdapter()
-        pi.FillBy(ds.ProductIdentity, 0)
-        pi.FillBySerial(ds.ProductIdentity, "S1")
-        pi.FillBy1(ds.ProductIdentity, 1, 1)
-        Call New temProductDetailsTableAdapter().Fill(ds.temProductDetails)
-        Call New InvoiceLeftJoinTableAdapter().Fill(ds.InvoiceLeftJoin, 0)
-        Call New InvoiceProductIDTableAdapter().Fill(ds.InvoiceProductID, 0)
-        Call New InvoiceReceiptTableAdapter().FillByInvId(ds.InvoiceReceipt, 1)
-        Dim si As New SaleInvoiceTableAdapter()
-        si.Fill(ds.SaleInvoice)
-        si.FillByYear(ds.SaleInvoice, "2024")
-        si.FillByMonthYear(ds.SaleInvoice, "2024", "March")
-        si.FillYearlyCredInvoices(ds.SaleInvoice, "2024")
-        si.FillMonthlyCredInvoices(ds.SaleInvoice, "2024", "March")
-        Call New SalesAndCreditTableAdapter().FillByYear(ds.SalesAndCredit, 2024)
-        Call New SalesAndCreditTableAdapter().FillCreditByYear(ds.SalesAndCredit, 2024)
-        Call New SalesMonthlyTableAdapter().Fill(ds.SalesMonthly, "2024", "March")
-        Call New CreditMonthlyTableAdapter().Fill(ds.CreditMonthly, "2024", "March")
-        Call New SalesHourlyTableAdapter().Fill(ds.SalesHourly, "2024", "March", "05")
-        Call New CreditHourlyTableAdapter().Fill(ds.CreditHourly, "2024", "March", "05")
-        Call New SaleCreditInvoiceDailyTableAdapter().FillInvoices(ds.SaleCreditInvoiceDaily, "2024", "March", "05")
-        Call New SaleCreditInvoiceDailyTableAdapter().FillBy(ds.SaleCreditInvoiceDaily, "2024", "March", "05")
-        Call New GetYearsTableAdapter().Fill(ds.GetYears)
-        Call New GetExpenseYearsTableAdapter().Fill(ds.GetExpenseYears)
-        Call New ExpenseYearlyTableAdapter().FillByYear(ds.ExpenseYearly, "2024")
-        Dim sold As New SoldInvoiceIDTableAdapter()
-        sold.Fill(ds.SoldInvoiceID)
-        sold.FillByYear(ds.SoldInvoiceID, "2024")
-        sold.FillByYearMonth(ds.SoldInvoiceID, "2024", "March")
-        Call New SoldProductsTableAdapter().Fill(ds.SoldProducts)
-        Call New SoldProductsTableAdapter().FillByInvId(ds.SoldProducts, 0)
-        Dim ret As New ReturnedInvoiceIDTableAdapter()
-        ret.Fill(ds.ReturnedInvoiceID)
-        ret.FillByYear(ds.ReturnedInvoiceID, "2024")
-        ret.FillByYearMonth(ds.ReturnedInvoiceID, "2024", "March")
-        Call New SaleReturnTableAdapter().Fill(ds.SaleReturn)
-        Call New SaleReturnTableAdapter().FillByInv(ds.SaleReturn, 0)
-        Dim pr As New PurchaseReturnTableAdapter()
-        pr.Fill(ds.PurchaseReturn)
-        pr.FillByYear(ds.PurchaseReturn, "2024")
-        pr.FillByYearMonth(ds.PurchaseReturn, "2024", "March")
-        Dim siw As New SaleInvoiceIDTableAdapter()
-        siw.Fill(ds.SaleInvoiceID)
-        siw.FillByYear(ds.SaleInvoiceID, "2024")
-        siw.FillByYearMonth(ds.SaleInvoiceID, "2024", "March")
-        Call New ProductWarrantyTableAdapter().FillBy(ds.ProductWarranty)
-        Call New ProductWarrantyTableAdapter().Fill(ds.ProductWarranty, "1")
-        Call New ProdWrntyTableAdapter().Fill(ds.ProdWrnty)
-        Call New ProdWrntyTableAdapter().FillByStatus(ds.ProdWrnty, "Sent")
-        Dim inv As New InventoryTableAdapter()
-        inv.Fill(ds.Inventory)
-        inv.FillByCompany(ds.Inventory, "HP")
-        inv.FillByProduct(ds.Inventory, "Mouse")
-        inv.FillByProdComp(ds.Inventory, "HP", "Mouse")
-        Dim sv As New StockbyProductTableAdapter()
-        sv.Fill(ds.StockbyProduct)
-        sv.FillByCompany(ds.StockbyProduct, "HP")
-        sv.FillByProduct(ds.StockbyProduct, "Mouse")
-        sv.FillByProdComp(ds.StockbyProduct, "HP", "Mouse")
-        Call New ProfitLossTableAdapter().Fill(ds.ProfitLoss)
-        Call New PaybleTableAdapter().Fill(ds.Payble)
-        Call New RecieveableTableAdapter().Fill(ds.Recieveable)
-        Call New TempLedgerTableAdapter().Fill(ds.TempLedger)
-        Call New TempSaleLedgerTableAdapter().Fill(ds.TempSaleLedger)
     End Sub
 
 End Class

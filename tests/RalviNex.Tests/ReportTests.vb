@@ -183,6 +183,30 @@ Public Class ReportTests
         End Try
     End Sub
 
+    ' The credit and expenses viewers open on this year: its credit invoices, its expenses' total.
+    <Fact>
+    Sub CreditAndExpensesViewersOpenOnThisYear()
+        FreshDataDirectory()
+        RalviNex.PubVar.GetInvoiceSize()    ' the program's first use creates the database
+        Dim thisYear As String = Date.Today.ToString("yyyy-01-02 10:00:00")
+        Dim lastYear As String = Date.Today.AddYears(-1).ToString("yyyy-01-02 10:00:00")
+        Sql("INSERT INTO SaleInvoice (InvoiceID, InvoiceDate, CustomerID, CustomerName, TotalAmount, Balance) VALUES (1, ?, 2001, 'Bilal Traders', 600, 600), (2, ?, 2001, 'Bilal Traders', 70, 70)", thisYear, lastYear)
+        Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Rent', ?, 400), ('Rent', ?, 350)", thisYear, lastYear)
+        Dim credit As New RalviNex.ReportViewerCredit()
+        credit.Show()
+        Dim expenses As New RalviNex.ReportViewerExpenses()
+        expenses.Show()
+        Try
+            Dim grid As DataGridView = Member(credit, "dgvSales")
+            Assert.Equal(1, grid.RowCount)
+            Assert.Equal(1, Convert.ToInt32(grid.Rows(0).Cells(0).Value))
+            Assert.Equal("400.00", CType(Member(expenses, "lblAmount"), Label).Text)
+        Finally
+            credit.Dispose()
+            expenses.Dispose()
+        End Try
+    End Sub
+
     ' Stock value opens from the report menu only after the report login; a wrong password keeps it shut.
     <Fact>
     Sub StockValueOpensBehindTheReportLogin()

@@ -40,7 +40,7 @@ Public Class SalesTests
         Run(f, "dataEntry_KeyPress", box, New KeyPressEventArgs(ChrW(13)))
     End Sub
 
-    ' Closes each message box shortly after it opens and counts it.
+    ' Closes each message box shortly after it opens (answering Yes where it asks) and counts it.
     Private Shared dismisser As Timer
 
     ' Stops the closing after each test, so that it does not take another test's message boxes
@@ -57,8 +57,9 @@ Public Class SalesTests
         AddHandler t.Tick, Sub()
                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                    If w.Modal Then
-                                       seen.Add(String.Join(" ", w.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                                       w.Close()
+                                       seen.Add(CStr(w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(w)))
+                                       Dim yes = w.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                                       If yes IsNot Nothing Then yes.PerformClick() Else w.Close()
                                    End If
                                Next
                            End Sub
@@ -157,6 +158,114 @@ Public Class SalesTests
         Next
         e.Dispose()
         RalviNex.PubVar.invNumber = 0
+    End Sub
+
+    ' A quantity edited in the grid is checked against that row's stock: the Mouse (8 in stock) takes 4 and
+    ' refuses 9, though the serialized Laptop (2 serials) was added after it.
+    <Fact>
+    Sub EditedQuantityIsCheckedAgainstItsOwnProduct()
+        Stock()
+        Dim messages = DismissMessages()
+        Dim f As New RalviNex.invoiceForm()
+        f.Show()
+        Application.DoEvents()
+        Scan(f, "222")
+        Scan(f, "111")
+        Dim mouse = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(1).Value) = 2)
+        For Each qty In {"4", "9"}
+            f.DataGridView1.CurrentCell = mouse.Cells(8)
+            Run(f, "DataGridView1_CellClick", f.DataGridView1, New DataGridViewCellEventArgs(8, mouse.Index))
+            mouse.Cells(8).Value = qty
+            Application.DoEvents()
+        Next
+        f.Dispose()
+        GC.Collect()                    ' the stock check leaves its connection open
+        GC.WaitForPendingFinalizers()
+        Assert.Single(messages)         ' "Item out of stock!" for 9
+        Assert.Contains("Item out of stock!", messages(0))
+        Assert.Equal(4L, Sql("SELECT Quantity FROM temProductDetails WHERE ProductID = 2"))
+    End Sub
+
+    ' A sale after a deposit made from the invoice form: the deposit takes invoice 1, the sale and its lines 2.
+    <Fact>
+    Sub SaleAfterADepositSharesItsNumberWithItsLines()
+        Stock()
+        Sql("INSERT INTO Customers (CustomerID, Name) VALUES (2001, 'Bilal')")
+        Dim messages = DismissMessages()
+        Dim f As New RalviNex.invoiceForm()
+        f.Show()
+        Application.DoEvents()
+        CType(Field(f, "btnDeposit"), Button).PerformClick()
+        Dim deposit As Form = Application.OpenForms.Cast(Of Form)().Single(Function(w) w.Name = "DepositForm")
+        CType(Field(deposit, "fldAmount"), TextBox).Text = "300"
+        CType(Field(deposit, "fldNarration"), TextBox).Text = "Advance"
+        CType(Field(deposit, "BtnSavee"), Button).PerformClick()
+        deposit.Dispose()
+        Application.DoEvents()
+        CType(Field(f, "fldCustomerName"), ComboBox).Text = "Walk In"
+        Scan(f, "3")
+        f.DataGridView1.Rows(0).Cells(7).Value = "20"
+        PricesTyped(f)
+        CType(Field(f, "btnUpdatePrice"), Button).PerformClick()
+        CType(Field(f, "fldCashReceived"), TextBox).Text = "20"
+        CType(Field(f, "btnSave"), Button).PerformClick()
+        f.Dispose()
+
+        Assert.Equal(True, Sql("SELECT IsDeposit FROM SaleInvoice WHERE InvoiceID = 1"))
+        Assert.Equal("Walk In", Sql("SELECT CustomerName FROM SaleInvoice WHERE InvoiceID = 2"))
+        Assert.Equal(2L, Sql("SELECT InvoiceID FROM BridgeProductInvoice WHERE ProductID = 3"))
+        Assert.Contains("Invoice No. '2' Saved", messages.Last())
+    End Sub
+
+    ' Invoice 1 on account to Bilal: Laptop 2 x 66000 (SN1, SN2) and Mouse 1500, total 133500, discount 500,
+    ' nothing received; the edit form shows it.
+    Private Shared Function EditCreditInvoice() As RalviNex.editinvoiceForm
+        Stock()
+        Sql("INSERT INTO SaleInvoice (InvoiceID, InvoiceDate, CustomerName, CustomerID, TotalAmount, Discount, CashReceived, Balance) VALUES (1, '2025-02-01 10:00:00', 'Bilal', 2001, 133500, 500, 0, 133000)")
+        Sql("INSERT INTO BridgeProductInvoice (ProductID, InvoiceID, OrderID, Quantity, SaleDate, SalePrice) VALUES (1, 1, 1, 2, '2025-02-01 10:00:00', 66000), (2, 1, 2, 1, '2025-02-01 10:00:00', 1500)")
+        Sql("UPDATE ProductIdentity SET InvoiceNo = 1, Status = 1")
+        Sql("UPDATE Orders SET Quantity = Quantity - 1 WHERE OrderID = 2")
+        Dim e As New RalviNex.editinvoiceForm()
+        e.Show()
+        CType(Field(e, "fldInvoiceNo"), TextBox).Text = "1"
+        CType(Field(e, "displayButton"), Button).PerformClick()
+        Return e
+    End Function
+
+    <Fact>
+    Sub CashReceivedOnAnUnpaidInvoiceIsSaved()
+        Dim messages = DismissMessages()
+        Dim e = EditCreditInvoice()
+        CType(Field(e, "fldCashReceived"), TextBox).Text = "50000"
+        CType(Field(e, "btnSave"), Button).PerformClick()
+        e.Dispose()
+        Assert.Equal(50000.0, Sql("SELECT CashReceived FROM SaleInvoice WHERE InvoiceID = 1"))
+        Assert.Equal(83000.0, Sql("SELECT Balance FROM SaleInvoice WHERE InvoiceID = 1"))
+    End Sub
+
+    ' Removing one serial takes its price off the total once, the discount stays, and the next save keeps that total.
+    <Fact>
+    Sub RemovingOneSerialLowersTheTotalByItsPrice()
+        Dim messages = DismissMessages()
+        Dim e = EditCreditInvoice()
+        Dim items As DataGridView = Field(e, "DataGridView1")
+        Dim laptop = items.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(1).Value) = 1)
+        items.CurrentCell = laptop.Cells(1)
+        Run(e, "DataGridView1_CellClick", items, New DataGridViewCellEventArgs(1, laptop.Index))
+        Dim serials As DataGridView = Field(e, "dgvSerial")
+        Dim sn2 = serials.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = "SN2")
+        serials.CurrentCell = sn2.Cells(0)
+        Run(e, "dgvSerial_CellClick", serials, New DataGridViewCellEventArgs(0, sn2.Index))
+        sn2.Cells(0).Value = True
+        CType(Field(e, "btnRemove"), Button).PerformClick()
+        Assert.Equal(67500.0, Sql("SELECT TotalAmount FROM SaleInvoice WHERE InvoiceID = 1"))
+        Assert.Equal(67000.0, Sql("SELECT Balance FROM SaleInvoice WHERE InvoiceID = 1"))
+        Assert.Equal(False, Sql("SELECT Status FROM ProductIdentity WHERE SerialNo = 'SN2'"))
+
+        CType(Field(e, "fldCashReceived"), TextBox).Text = "1000"
+        CType(Field(e, "btnSave"), Button).PerformClick()
+        e.Dispose()
+        Assert.Equal(67500.0, Sql("SELECT TotalAmount FROM SaleInvoice WHERE InvoiceID = 1"))
     End Sub
 
 End Class

@@ -132,7 +132,8 @@ Public Class SettingsTests
         Dim viewer As Microsoft.Reporting.WinForms.ReportViewer = PreviewOfNewInvoice()
         Dim rows As DataTable = CType(viewer.LocalReport.DataSources(0).Value, DataTable)
         Assert.Equal("Acme Traders", rows.Rows(0)("CompanyName"))
-        Assert.Contains("CompanyLogo.png", HeaderOf(viewer))
+        Assert.Equal(New Size(120, 60), viewer.Controls.OfType(Of PictureBox)().Single().Image.Size)
+        Assert.DoesNotContain("CompanyLogo.png", HeaderOf(viewer))
     End Sub
 
     <Fact>
