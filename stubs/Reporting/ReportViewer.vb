@@ -66,9 +66,7 @@ Namespace Global.Microsoft.Reporting.WinForms
             Dim uri As Uri = Nothing
             If Not Uri.TryCreate(value, UriKind.Absolute, uri) OrElse Not uri.IsFile OrElse Not File.Exists(uri.LocalPath) Then Return Nothing
             Try
-                Using stream As New FileStream(uri.LocalPath, FileMode.Open, FileAccess.Read), image As Image = Image.FromStream(stream)
-                    Return New Bitmap(image)
-                End Using
+                Return Image.FromStream(New MemoryStream(File.ReadAllBytes(uri.LocalPath)))
             Catch ex As ArgumentException
                 Return Nothing
             End Try
