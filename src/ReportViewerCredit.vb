@@ -357,6 +357,7 @@ Public Class ReportViewerCredit
     Private Sub ReportViewerCredit_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Filling GetYears populates comboBoxYear through GetYearsBindingSource.
         Me.GetYearsTableAdapter.Fill(Me.dbRalviNexDataSet.GetYears)
+        If comboBoxYear.Items.Count > 0 Then comboBoxYear.SelectedIndex = 0
         comboBoxYear.Select()
 
         ' Opens on this year's invoice list, matching rbtnInvoice being checked at design time.

@@ -67,6 +67,7 @@ Public Class ReportViewerExpenses
 
     Private Sub ReportViewerReceiveable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetExpenseYearsTableAdapter.Fill(Me.dbRalviNexDataSet.GetExpenseYears)
+        If comboBoxYear.Items.Count > 0 Then comboBoxYear.SelectedIndex = 0
         LoadYearlyExpenses(Date.Now.Year.ToString())
         comboBoxYear.Select()
 

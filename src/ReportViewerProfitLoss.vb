@@ -108,6 +108,7 @@ Public Class ReportViewerProfitLoss
         LoginReport.Show()
 
         Me.GetYearsTableAdapter.Fill(Me.dbRalviNexDataSet.GetYears)
+        If comboBoxYear.Items.Count > 0 Then comboBoxYear.SelectedIndex = 0
 
         obReports.MakeProfitReportYearly(Date.Today.Year.ToString)
 

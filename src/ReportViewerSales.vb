@@ -397,6 +397,7 @@ Public Class ReportViewerSales
     Private Sub ReportViewerSales_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Years are filled first so comboBoxYear has items before the report loads.
         GetYearsTableAdapter.Fill(Me.dbRalviNexDataSet.GetYears)
+        If comboBoxYear.Items.Count > 0 Then comboBoxYear.SelectedIndex = 0
         ' The first view is always the current calendar year, whatever the year box shows.
         LoadYearlySales(Date.Today.Year)
         comboBoxYear.Select()

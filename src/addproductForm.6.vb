@@ -55,6 +55,9 @@ Partial Public Class addproductForm
         Me.PurchaseReturnTableAdapter.Fill(Me.DbRalviNexDataSet.PurchaseReturn)
         Me.CustomersTableAdapter.Fill(Me.DbRalviNexDataSet.Customers)
         Me.GetYearsTableAdapter.Fill(Me.DbRalviNexDataSet.GetYears)
+        For Each yearBox As ComboBox In {comboBoxYearSold, comboBoxRetYear, comboBoxPrRetYear, comboBoxWrntyYear}
+            If yearBox.Items.Count > 0 Then yearBox.SelectedIndex = 0
+        Next
         Me.ReturnedInvoiceIDTableAdapter.Fill(Me.DbRalviNexDataSet.ReturnedInvoiceID)
         Me.SoldInvoiceIDTableAdapter.Fill(Me.DbRalviNexDataSet.SoldInvoiceID)
 

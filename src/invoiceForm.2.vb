@@ -43,6 +43,7 @@ Partial Public Class invoiceForm
         fldCity.Text = ""
         fldContactNo.Text = ""
         fldCashReceived.Text = ""
+        If rbtnCustReg.Checked Then fldCashReceived.Text = "0.00"
         fldTotalAmount.Text = "0.00"
         fldNewTotal.Text = "0.00"
         fldDisAmount.Text = "0.00"

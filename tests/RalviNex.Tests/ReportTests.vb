@@ -183,27 +183,43 @@ Public Class ReportTests
         End Try
     End Sub
 
-    ' The credit and expenses viewers open on this year: its credit invoices, its expenses' total.
+    ' The year viewers open on this year, shown in their Year box (the newest of the list), so a month alone or a
+    ' change of view keeps to it; on a new database, with no years yet, they open with the box empty.
     <Fact>
-    Sub CreditAndExpensesViewersOpenOnThisYear()
+    Sub YearViewersOpenOnThisYear()
         FreshDataDirectory()
         RalviNex.PubVar.GetInvoiceSize()    ' the program's first use creates the database
-        Dim thisYear As String = Date.Today.ToString("yyyy-01-02 10:00:00")
-        Dim lastYear As String = Date.Today.AddYears(-1).ToString("yyyy-01-02 10:00:00")
-        Sql("INSERT INTO SaleInvoice (InvoiceID, InvoiceDate, CustomerID, CustomerName, TotalAmount, Balance) VALUES (1, ?, 2001, 'Bilal Traders', 600, 600), (2, ?, 2001, 'Bilal Traders', 70, 70)", thisYear, lastYear)
-        Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Rent', ?, 400), ('Rent', ?, 350)", thisYear, lastYear)
-        Dim credit As New RalviNex.ReportViewerCredit()
-        credit.Show()
-        Dim expenses As New RalviNex.ReportViewerExpenses()
-        expenses.Show()
+        Dim viewers As Func(Of Form()) = Function() {New RalviNex.ReportViewerSales(), New RalviNex.ReportViewerCredit(), New RalviNex.ReportViewerExpenses(), New RalviNex.ReportViewerProfitLoss()}
+        Dim opened As Form() = viewers()
         Try
-            Dim grid As DataGridView = Member(credit, "dgvSales")
-            Assert.Equal(1, grid.RowCount)
-            Assert.Equal(1, Convert.ToInt32(grid.Rows(0).Cells(0).Value))
-            Assert.Equal("400.00", CType(Member(expenses, "lblAmount"), Label).Text)
+            For Each v In opened
+                v.Show()
+                Assert.Equal("", CType(Member(v, "comboBoxYear"), ComboBox).Text)
+            Next
+            Dim thisYear As String = Date.Today.ToString("yyyy-01-02 10:00:00")
+            Dim lastYear As String = Date.Today.AddYears(-1).ToString("yyyy-01-02 10:00:00")
+            Sql("INSERT INTO SaleInvoice (InvoiceID, InvoiceDate, CustomerID, CustomerName, TotalAmount, Balance) VALUES (1, ?, 2001, 'Bilal Traders', 600, 600), (2, ?, 2001, 'Bilal Traders', 70, 70)", thisYear, lastYear)
+            Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Rent', ?, 400), ('Rent', ?, 350)", thisYear, lastYear)
+            opened = viewers()
+            For Each v In opened
+                v.Show()
+                Assert.Equal(Date.Today.Year.ToString(), CType(Member(v, "comboBoxYear"), ComboBox).Text)
+            Next
+            Dim sales As DataGridView = Member(opened(0), "dgvSales")
+            CType(Member(opened(0), "comboBoxMonth"), ComboBox).SelectedItem = "January"
+            Assert.Equal(1, sales.RowCount)
+            Assert.Equal(600.0, Convert.ToDouble(sales.Rows(0).Cells(1).Value))
+            Dim credit As DataGridView = Member(opened(1), "dgvSales")
+            Assert.Equal(1, credit.RowCount)
+            Assert.Equal(1, Convert.ToInt32(credit.Rows(0).Cells(0).Value))
+            CType(Member(opened(1), "rbtnSales"), RadioButton).Checked = True
+            CType(Member(opened(1), "rbtnInvoice"), RadioButton).Checked = True
+            Assert.Equal(1, Convert.ToInt32(credit.Rows(0).Cells(0).Value))
+            Assert.Equal("400.00", CType(Member(opened(2), "lblAmount"), Label).Text)
         Finally
-            credit.Dispose()
-            expenses.Dispose()
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Dispose()
+            Next
         End Try
     End Sub
 

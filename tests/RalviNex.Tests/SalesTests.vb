@@ -217,6 +217,29 @@ Public Class SalesTests
         Assert.Contains("Invoice No. '2' Saved", messages.Last())
     End Sub
 
+    ' Two credit sales in a row to a registered customer, Credit Sale staying checked: the first save leaves
+    ' Received at 0.00, so the second saves too.
+    <Fact>
+    Sub SecondCreditSaleInARowIsSaved()
+        Stock()
+        Sql("INSERT INTO Customers (CustomerID, Name) VALUES (2001, 'Bilal')")
+        Dim messages = DismissMessages()
+        Dim f As New RalviNex.invoiceForm()
+        f.Show()
+        Application.DoEvents()
+        CType(Field(f, "rbtnCustReg"), RadioButton).Checked = True
+        For Each price In {"20", "10"}
+            CType(Field(f, "fldCustomerName"), ComboBox).SelectedValue = 2001
+            Scan(f, "3")
+            f.DataGridView1.Rows(0).Cells(7).Value = price
+            PricesTyped(f)
+            CType(Field(f, "btnUpdatePrice"), Button).PerformClick()
+            CType(Field(f, "btnSave"), Button).PerformClick()
+        Next
+        f.Dispose()
+        Assert.Equal("20|10", String.Join("|", {1, 2}.Select(Function(id) Sql("SELECT Balance FROM SaleInvoice WHERE InvoiceID = ? AND CustomerID = 2001", id).ToString)))
+    End Sub
+
     ' Invoice 1 on account to Bilal: Laptop 2 x 66000 (SN1, SN2) and Mouse 1500, total 133500, discount 500,
     ' nothing received; the edit form shows it.
     Private Shared Function EditCreditInvoice() As RalviNex.editinvoiceForm

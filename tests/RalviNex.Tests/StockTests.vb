@@ -197,11 +197,14 @@ Public Class StockTests
         SoldLaptop()
         Sql("INSERT INTO SaleReturn (ProductID, InvoiceID, ReturnDate, AmountReturned, Quantity, SerialNo) VALUES (1, 1, '2025-03-11 10:00:00', 650, 1, 'SN1')")
         Sql("INSERT INTO PurchaseReturn (ProductID, OrderID, AmountReturned, ReturnDate, Quantity, SerialNo) VALUES (1, 1, 480, '2025-03-12 10:00:00', 1, 'SN2')")
+        Sql("INSERT INTO SaleInvoice (InvoiceDate, CustomerName, TotalAmount, CashReceived) VALUES ('2026-01-05 10:00:00', 'Jim', 90, 90)")
         Dim form As Form = OpenProductForm()
         Dim t As Timer = DismissMessageBoxes()
         Dim tabs As TabControl = Ctl(form, "TabControl1")
 
         tabs.SelectedIndex = 1
+        ' Each Year box opens on the newest year of its list.
+        Dim years As String = String.Join("|", {"comboBoxYearSold", "comboBoxRetYear", "comboBoxPrRetYear", "comboBoxWrntyYear"}.Select(Function(n) CType(Ctl(form, n), ComboBox).Text))
         Pick(form, "comboBoxYearSold", "2025")
         Pick(form, "comboBoxMonthSold", "March")
         Pick(form, "comboBoxInvNumSold", "1")
@@ -227,6 +230,7 @@ Public Class StockTests
         Assert.Equal("SN2", CType(Ctl(form, "fldPrRetSerial"), TextBox).Text)
         t.Stop()
         form.Dispose()
+        Assert.Equal("2026|2026|2026|2026", years)
     End Sub
 
     ' The item is clicked in the grid before each press of the warranty button, which moves the claim one step: Sent,
