@@ -40,6 +40,13 @@ Public Class SalesTests
         Run(f, "dataEntry_KeyPress", box, New KeyPressEventArgs(ChrW(13)))
     End Sub
 
+    Private Shared Function OpenInvoiceForm() As RalviNex.invoiceForm
+        Dim f As New RalviNex.invoiceForm()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
     ' Closes each message box shortly after it opens (answering Yes where it asks) and counts it.
     Private Shared dismisser As Timer
 
@@ -71,9 +78,7 @@ Public Class SalesTests
     Sub WalkInSaleTakesStockAcrossOrdersAndKeepsTheBalance()
         Stock()
         Dim messages = DismissMessages()
-        Dim f As New RalviNex.invoiceForm()
-        f.Show()
-        Application.DoEvents()
+        Dim f = OpenInvoiceForm()
         CType(Field(f, "fldCustomerName"), ComboBox).Text = "Walk In"
         For i = 1 To 4
             Scan(f, "222")              ' barcode
@@ -101,9 +106,7 @@ Public Class SalesTests
     Sub ScannedSerialIsSoldAndItsOrderRecounted()
         Stock()
         Dim messages = DismissMessages()
-        Dim f As New RalviNex.invoiceForm()
-        f.Show()
-        Application.DoEvents()
+        Dim f = OpenInvoiceForm()
         CType(Field(f, "fldCustomerName"), ComboBox).Text = "Walk In"
         Scan(f, "SN2")
         Assert.Equal(1, f.DataGridView1.Rows.Count)
@@ -124,9 +127,7 @@ Public Class SalesTests
     Sub QuantityAboveStockAndUnknownCodeAddNothing()
         Stock()
         Dim messages = DismissMessages()
-        Dim f As New RalviNex.invoiceForm()
-        f.Show()
-        Application.DoEvents()
+        Dim f = OpenInvoiceForm()
         Scan(f, "NOSUCH")
         For i = 1 To 5
             Scan(f, "3")
@@ -166,9 +167,7 @@ Public Class SalesTests
     Sub EditedQuantityIsCheckedAgainstItsOwnProduct()
         Stock()
         Dim messages = DismissMessages()
-        Dim f As New RalviNex.invoiceForm()
-        f.Show()
-        Application.DoEvents()
+        Dim f = OpenInvoiceForm()
         Scan(f, "222")
         Scan(f, "111")
         Dim mouse = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(1).Value) = 2)
@@ -192,9 +191,7 @@ Public Class SalesTests
         Stock()
         Sql("INSERT INTO Customers (CustomerID, Name) VALUES (2001, 'Bilal')")
         Dim messages = DismissMessages()
-        Dim f As New RalviNex.invoiceForm()
-        f.Show()
-        Application.DoEvents()
+        Dim f = OpenInvoiceForm()
         CType(Field(f, "btnDeposit"), Button).PerformClick()
         Dim deposit As Form = Application.OpenForms.Cast(Of Form)().Single(Function(w) w.Name = "DepositForm")
         CType(Field(deposit, "fldAmount"), TextBox).Text = "300"
@@ -223,10 +220,8 @@ Public Class SalesTests
     Sub SecondCreditSaleInARowIsSaved()
         Stock()
         Sql("INSERT INTO Customers (CustomerID, Name) VALUES (2001, 'Bilal')")
-        Dim messages = DismissMessages()
-        Dim f As New RalviNex.invoiceForm()
-        f.Show()
-        Application.DoEvents()
+        DismissMessages()
+        Dim f = OpenInvoiceForm()
         CType(Field(f, "rbtnCustReg"), RadioButton).Checked = True
         For Each price In {"20", "10"}
             CType(Field(f, "fldCustomerName"), ComboBox).SelectedValue = 2001
