@@ -41,6 +41,8 @@ Public Class BarCodePrintSearch
                 While dr.Read
                     compName = dr(0).ToString()
                 End While
+                dr.Close()
+                OleDBConn.Close()
             End With
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
@@ -49,9 +51,9 @@ Public Class BarCodePrintSearch
     End Function
 
     Private Sub RemoveBarcodes()
+        Dim OleDbConn As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
         Try
             With New OleDbCommand
-                Dim OleDbConn As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
                 OleDbConn.Open()
                 .Connection = OleDbConn
 
@@ -77,10 +79,11 @@ Public Class BarCodePrintSearch
 
                     .CommandText = sql
                     .ExecuteNonQuery()
-                    OleDbConn.Close()
                 End If
+                OleDbConn.Close()
             End With
         Catch ex As Exception
+            OleDbConn.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
     End Sub
@@ -99,6 +102,7 @@ Public Class BarCodePrintSearch
     End Sub
 
     Private Sub SearchProduct(ByVal rowIndex As Integer)
+        Dim OleDbConn As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
         Try
             ' Reset before the lookup, so an out-of-range rowIndex leaves the quantity box enabled
             ' and the product treated as non-serialized.
@@ -106,7 +110,6 @@ Public Class BarCodePrintSearch
             Me.txtQuantity.BackColor = Color.FromName("InactiveBorder")
             Me.txtQuantity.Enabled = True
             With New OleDbCommand
-                Dim OleDbConn As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
                 OleDbConn.Open()
                 .Connection = OleDbConn
 
@@ -139,7 +142,8 @@ Public Class BarCodePrintSearch
                 Me.txtQuantity.Text = dgvProdDetails.Rows(rowIndex).Cells(6).Value.ToString
             End With
         Catch ex As Exception
-
+            OleDbConn.Close()
+            MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
     End Sub
 #End Region
@@ -160,6 +164,7 @@ Public Class BarCodePrintSearch
         ' generated and only ever holds this click's rows.
         RemoveBarcodes()
 
+        Dim OleDbConnAdd As OleDbConnection = Nothing
         Try
             If Me.txtQuantity.Text <> "" And Me.txtQuantity.Text <> " " And Me.dgvProdDetails.RowCount > 0 Then
                 If Me.txtQuantity.Text <> "0" Then
@@ -174,7 +179,7 @@ Public Class BarCodePrintSearch
                     Dim myFunc As New MyFunctions
                     ' Both commands share one connection. Inserts go through cmdAdd so cmd's
                     ' reader and its two select parameters stay untouched.
-                    Dim OleDbConnAdd As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+                    OleDbConnAdd = New OleDbConnection(My.Settings.dbRalviNexConnectionString)
                     cmd.Connection = OleDbConnAdd
                     cmdAdd.Connection = OleDbConnAdd
                     OleDbConnAdd.Open()
@@ -227,9 +232,9 @@ Public Class BarCodePrintSearch
                             dr.Close()
 
                             For i As Integer = 1 To prev_qty
-                                ' The serial text is the PID squared, e.g. PID 12 gives "144". A
-                                ' PID above 46340 overflows Integer and throws.
-                                Me.PictureBox1.Image = myFunc.createBarCodeWithDescription(GetCompanyName(), Convert.ToString(prev_pid * prev_pid), prev_pid.ToString, Color.Black, 50, True)
+                                ' The serial text is the PID squared, e.g. PID 12 gives "144". The
+                                ' square is taken as Long.
+                                Me.PictureBox1.Image = myFunc.createBarCodeWithDescription(GetCompanyName(), Convert.ToString(CLng(prev_pid) * prev_pid), prev_pid.ToString, Color.Black, 50, True)
 
                                 sql = "INSERT INTO Barcode (PID, SerialNum, imgs) VALUES(?, ?, ?)"
 
@@ -238,7 +243,7 @@ Public Class BarCodePrintSearch
                                 cmd.CommandText = sql
                                 cmd.Parameters.Clear()
                                 cmd.Parameters.AddWithValue("?", prev_pid)
-                                cmd.Parameters.AddWithValue("?", (prev_pid * prev_pid).ToString)
+                                cmd.Parameters.AddWithValue("?", (CLng(prev_pid) * prev_pid).ToString)
                                 cmd.Parameters.AddWithValue("?", myFunc.createBarcodeImage(Me.PictureBox1.Image, prev_pid.ToString))
                                 cmd.ExecuteNonQuery()
                             Next
@@ -261,6 +266,7 @@ Public Class BarCodePrintSearch
                 MsgBox("Please select a Product ID or enter quantity to print barcodes!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
             End If
         Catch ex As Exception
+            If OleDbConnAdd IsNot Nothing Then OleDbConnAdd.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
     End Sub
@@ -311,12 +317,16 @@ Public Class BarCodePrintSearch
             Me.txtQuantity.Select()
         ElseIf e.KeyCode = Keys.Down Then
             ' CurrentCell still holds the old row here, so ±1 anticipates the grid's move. At the
-            ' first or last row the index is out of range and SearchProduct swallows the error.
+            ' first or last row the grid does not move, so no lookup is made.
             selectedIndex = Me.dgvProdDetails.CurrentCell.RowIndex + 1
-            SearchProduct(selectedIndex)
+            If selectedIndex < Me.dgvProdDetails.RowCount Then
+                SearchProduct(selectedIndex)
+            End If
         ElseIf e.KeyCode = Keys.Up Then
             selectedIndex = Me.dgvProdDetails.CurrentCell.RowIndex - 1
-            SearchProduct(selectedIndex)
+            If selectedIndex >= 0 Then
+                SearchProduct(selectedIndex)
+            End If
         ElseIf e.KeyCode = Keys.Left Then
             Me.comboBoxProdId.Select()
         End If
@@ -331,9 +341,8 @@ Public Class BarCodePrintSearch
     End Sub
 
     Private Sub txtQuantity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQuantity.KeyPress
-        ' Convert.ToChar(Keys.Delete) is character 46, so "." is let through as well as digits and
-        ' Backspace.
-        If Char.IsDigit(e.KeyChar) OrElse e.KeyChar = Convert.ToChar(Keys.Delete) OrElse e.KeyChar = Convert.ToChar(Keys.Back) Then
+        ' Only digits and Backspace are let through.
+        If Char.IsDigit(e.KeyChar) OrElse e.KeyChar = Convert.ToChar(Keys.Back) Then
             e.Handled = False
         Else
             e.Handled = True
