@@ -50,8 +50,8 @@ Public Class DepositForm
         ' Stays 0 for "- Cash Purchase -".
         Dim custID As Integer = 0
 
+        Dim conn As System.Data.OleDb.OleDbConnection = Nothing
         Try
-            Dim conn As System.Data.OleDb.OleDbConnection
             Dim sql As String
             Dim cmd As System.Data.OleDb.OleDbCommand
             conn = New System.Data.OleDb.OleDbConnection(My.Settings.dbRalviNexConnectionString)
@@ -68,10 +68,10 @@ Public Class DepositForm
 
                     If chkPayCash.Checked = True Then
                         ' Checked puts the amount in TotalAmount with CashReceived 0; unchecked
-                        ' does the reverse. Balance is always the negated amount, so 500 gives
-                        ' -500.
+                        ' does the reverse. Balance is TotalAmount less CashReceived, so 500 gives
+                        ' 500 or -500.
                         sql = "INSERT INTO SaleInvoice (InvoiceDate, CustomerName, CustomerID, Narration, TotalAmount, Discount, CashReceived, Balance, IsDeposit) " & _
-                            " VALUES (?, ?, ?, ?, ?, 0, 0, 0-?, true)"
+                            " VALUES (?, ?, ?, ?, ?, 0, 0, ?, true)"
                     Else
                         sql = "INSERT INTO SaleInvoice (InvoiceDate, CustomerName, CustomerID, Narration, TotalAmount, Discount, CashReceived, Balance, IsDeposit) " & _
                             " VALUES (?, ?, ?, ?, 0, 0, ?, 0-?, true)"
@@ -114,6 +114,8 @@ Public Class DepositForm
             End If
         Catch ex As Exception
             MsgBox(ex.ToString, vbExclamation, "Ixrodor - Point of Sale")
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
