@@ -57,7 +57,7 @@ Public Module PubVar
         Dim s As String
         Try
 
-            Dim cnRalviNex As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+            Using cnRalviNex As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
             cnRalviNex.Open()
 
             ' Only company 1 is read; with no row or an error, Nothing is returned.
@@ -71,6 +71,7 @@ Public Module PubVar
             End While
             dr.Close()
             cnRalviNex.Close()
+            End Using
         Catch ex As Exception
             ' Errors are shown to the user and not rethrown.
             MsgBox(ex.ToString, vbExclamation + vbOKOnly, "Fabrikam - POS")
