@@ -27,9 +27,9 @@ Public Class ReportViewer
             If objDR.HasRows Then
 
                 While objDR.Read()
-                    ' max() returns one row even on an empty table; its NULL becomes "", so
-                    ' Convert.ToInt32 throws and invID stays 0.
-                    invID = Convert.ToInt32(objDR(0).ToString)
+                    ' max() returns one row even on an empty table; its NULL is skipped, so
+                    ' invID stays 0.
+                    If Not IsDBNull(objDR(0)) Then invID = Convert.ToInt32(objDR(0).ToString)
                 End While
             End If
 
@@ -116,8 +116,7 @@ Public Class ReportViewer
 
     Private Sub ShowInvoice()
 
-        If SearchInvoice.Text <> "" And IsNumeric(SearchInvoice.Text) Then
-            invId = Convert.ToInt32(SearchInvoice.Text)
+        If SearchInvoice.Text <> "" And Integer.TryParse(SearchInvoice.Text, invId) Then
 
             If CheckInvoices(invId) = True Then
                 LoadReportByInvId(invId)
