@@ -215,8 +215,8 @@ Public Class ReportViewerAccounts
 
         End If
 
-        ' If neither button is checked, Item(0) throws here on the worker thread, and no
-        ' completion handler is attached to report it.
+        ' If neither button is checked, Item(0) throws here on the worker thread, and the
+        ' completion handler reports it.
         Me.MyProcess = New Process
 
         With MyProcess
@@ -226,6 +226,12 @@ Public Class ReportViewerAccounts
             .StartInfo.FileName = PubVar.listReportPath.Item(0)
             .Start()
         End With
+    End Sub
+
+    Private Sub bWorker_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bWorker.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Cannot print report! " & e.Error.Message, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+        End If
     End Sub
 
     Private Sub dgvAccRpt_CellMouseEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvAccRpt.CellMouseEnter
