@@ -112,10 +112,10 @@ Public Class ReportViewerSales
     ' Close Sale File If Already Open
     Private Sub CloseFile()
         Try
-            ' Waits up to 1 second (1000 ms) for the viewer to exit before closing its window.
+            ' Asks the viewer to close its window, then waits up to 1 second (1000 ms) for it to exit.
             ' When nothing was printed MyProcess is Nothing; the exception is caught and ignored.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch exError As Exception
@@ -345,9 +345,10 @@ Public Class ReportViewerSales
     Private Sub SearchInvoice()
         Try
             ' IsNumeric accepts text such as "1.5" or "99999999999" that Integer.Parse rejects;
-            ' the exception lands in the empty Catch and no message is shown.
+            ' the exception is raised before the connection opens and its message is shown.
             If txtSearch.Text <> "" And IsNumeric(txtSearch.Text) Then
                 Dim existFlag As Boolean
+                Dim invoiceID As Integer = Integer.Parse(txtSearch.Text)
                 Dim connection = New OleDbConnection(My.Settings.dbRalviNexConnectionString)
                 connection.Open()
 
@@ -357,7 +358,7 @@ Public Class ReportViewerSales
                 Dim command As New OleDbCommand(sqlStr, connection)
                 ' OleDb binds "?" placeholders by position, so the name "@InvoiceID" is ignored
                 ' and only the order of the Add calls matters.
-                command.Parameters.AddWithValue("@InvoiceID", Integer.Parse(txtSearch.Text))
+                command.Parameters.AddWithValue("@InvoiceID", invoiceID)
                 Dim dataReader As OleDbDataReader = command.ExecuteReader()
                 ' existFlag turns True on the first row read; with no match the loop body never
                 ' runs and it stays False.
@@ -381,13 +382,15 @@ Public Class ReportViewerSales
                 MsgBox("Please enter a valid invoice number to continue!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ixrodor - Point of Sale")
         End Try
     End Sub
     Private Sub ChangeComboboxIndex(ByVal comboBox As ComboBox)
         ' FindString returns the first item that starts with the text, ignoring case, or -1.
-        ' Typing "1" in the day box picks "10" at index 9, not "01". Setting SelectedIndex fires
-        ' SelectedIndexChanged, which reloads the report.
+        ' The day box is matched exactly after padding to two digits, so typing "1" picks "01".
+        ' Setting SelectedIndex fires SelectedIndexChanged, which reloads the report.
         Dim tempIndex As Integer = comboBox.FindString(comboBox.Text)
+        If comboBox Is comboBoxDay Then tempIndex = comboBox.FindStringExact(comboBox.Text.PadLeft(2, "0"c))
         comboBox.SelectedIndex = tempIndex
     End Sub
 #End Region
@@ -477,8 +480,10 @@ Public Class ReportViewerSales
         ElseIf comboBoxMonth.Text <> "" And comboBoxDay.Text = "" Then
             LoadMonthlySales()
         Else
-            ' With no month chosen the year shown is today's, not the one in the year box.
-            LoadYearlySales(Date.Today.Year)
+            ' With no month chosen the year shown is the one in the year box, or today's if it holds none.
+            Dim selectedYear As Integer
+            If Not Integer.TryParse(comboBoxYear.Text, selectedYear) Then selectedYear = Date.Today.Year
+            LoadYearlySales(selectedYear)
         End If
     End Sub
 
