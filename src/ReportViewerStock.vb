@@ -63,7 +63,7 @@ Public Class ReportViewerStock
 
         ' Two Nothing values or equal values count as repeated; otherwise values are compared by
         ' their string form, so 5 and "5" match.
-        If currentCell.Value = previousCell.Value OrElse (currentCell.Value IsNot Nothing AndAlso previousCell.Value IsNot Nothing AndAlso currentCell.Value.ToString = previousCell.Value.ToString) Then
+        If Object.Equals(currentCell.Value, previousCell.Value) OrElse (currentCell.Value IsNot Nothing AndAlso previousCell.Value IsNot Nothing AndAlso currentCell.Value.ToString = previousCell.Value.ToString) Then
             Return True
         End If
         Return False
@@ -176,6 +176,7 @@ Public Class ReportViewerStock
             Dim rp As New ExportReport
             Dim sTitle As String = "iPOS - Inventory"
             rp.PrintReport(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "Word", "MS Word Document", ".doc")
+            If MyProcess IsNot Nothing Then MyProcess.Dispose()
             MyProcess = New Diagnostics.Process
             MyProcess.StartInfo.CreateNoWindow = False
             MyProcess.StartInfo.Verb = "open"
