@@ -16,9 +16,9 @@ Public Class ReportViewerStockValue
             totalValue += Convert.ToDouble(dr.Cells(6).Value)
         Next
 
-        ' With this format and invariant culture, 12345.6 shows as "12,345.60". The two integer
-        ' placeholders also pad small values, so 5 shows as "05.00".
-        lblAmount.Text = totalValue.ToString("0,0.00", Globalization.CultureInfo.InvariantCulture)
+        ' With this format and invariant culture, 12345.6 shows as "12,345.60" and 5 shows as
+        ' "5.00".
+        lblAmount.Text = totalValue.ToString("#,0.00", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub CloseFile()
@@ -256,6 +256,7 @@ Public Class ReportViewerStockValue
         ' DeleteFile later act on that same path.
         expReport.PrintReport(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "Word", "MS Word Document", format)
 
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New Process
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"
