@@ -89,6 +89,7 @@ Public Class ReportViewerWarranty
             Dim expRep As New ExportReport()
             Dim fName As String = "iPOS - Warranty"
             expRep.PrintReport(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "Word", "MS Word Document", ".doc")
+            If MyProcess IsNot Nothing Then MyProcess.Dispose()
             MyProcess = New Process()
             MyProcess.StartInfo.CreateNoWindow = False
             MyProcess.StartInfo.Verb = "open"
