@@ -76,7 +76,7 @@ Public Class Reports
         Dim cmd2 As New OleDbCommand
         amount = 0.0
 
-        Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+        Using con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
         con.Open()
         cmd.Connection = con
         Dim myCmd As String
@@ -130,6 +130,7 @@ Public Class Reports
         Loop
         reader.Close()
         con.Close()
+        End Using
     End Sub
 
     ''' <summary>
@@ -209,10 +210,10 @@ Public Class Reports
         RemoveTempProfit()
         Try
             Dim cmd2, cmd As OleDbCommand
-            Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+            Using con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
             Dim reader, readerExpense As OleDbDataReader
 
-            Dim amount, amountExpense, prRemaining As Integer
+            Dim amount, amountExpense, prRemaining As Double
             amount = 0 : amountExpense = 0 : prRemaining = 0
 
 
@@ -229,7 +230,7 @@ Public Class Reports
 
             reader = cmd.ExecuteReader()
             Do While reader.Read
-                amount = Convert.ToInt32(reader(0).ToString())
+                amount = Convert.ToDouble(reader(0).ToString())
                 prMonth = reader(1).ToString()
 
 
@@ -242,7 +243,7 @@ Public Class Reports
 
                 readerExpense = cmd2.ExecuteReader()
                 Do While readerExpense.Read
-                    amountExpense += Convert.ToInt32(readerExpense(0).ToString())
+                    amountExpense += Convert.ToDouble(readerExpense(0).ToString())
                 Loop
                 readerExpense.Close()
 
@@ -266,6 +267,7 @@ Public Class Reports
 
 
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
@@ -285,13 +287,13 @@ Public Class Reports
             ' when no sale row was read.
             Dim saleMonth As String = prMonth
             Dim cmd, cmd2 As OleDbCommand
-            Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+            Using con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
             Dim reader, readerExpense As OleDbDataReader
 
-            Dim amount, amountExpense, prRemaining As Integer
+            Dim amount, amountExpense, prRemaining As Double
             amount = 0 : amountExpense = 0 : prRemaining = 0
             Dim DayListExpense As New List(Of String)
-            Dim ExpenseAmount As New List(Of Integer)
+            Dim ExpenseAmount As New List(Of Double)
 
             ' Expenses are read first so the day list exists before the sales loop removes days
             ' from it.
@@ -304,7 +306,7 @@ Public Class Reports
 
             readerExpense = cmd.ExecuteReader()
             Do While readerExpense.Read
-                ExpenseAmount.Add(Convert.ToInt32(readerExpense(0).ToString()))
+                ExpenseAmount.Add(Convert.ToDouble(readerExpense(0).ToString()))
                 DayListExpense.Add(readerExpense(1).ToString())
 
             Loop
@@ -322,7 +324,7 @@ Public Class Reports
 
             reader = cmd.ExecuteReader()
             Do While reader.Read
-                amount = Convert.ToInt32(reader(0).ToString())
+                amount = Convert.ToDouble(reader(0).ToString())
                 saleMonth = reader(1).ToString()
                 Day = reader(2).ToString()
 
@@ -345,7 +347,7 @@ Public Class Reports
 
                 readerExpense = cmd2.ExecuteReader()
                 Do While readerExpense.Read
-                    amountExpense += Convert.ToInt32(readerExpense(0).ToString())
+                    amountExpense += Convert.ToDouble(readerExpense(0).ToString())
                 Loop
                 readerExpense.Close()
                 prRemaining = amount - amountExpense
@@ -375,6 +377,7 @@ Public Class Reports
             Next
             reader.Close()
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
