@@ -175,6 +175,7 @@ Public Class SendReports
             ProgressBar1.Refresh()
             Using smtp As New System.Net.Mail.SmtpClient()
                 Dim mr As Integer
+                Dim sendError As Exception = Nothing
 
                 ' Answering Yes resends the same message; No leaves the loop without sending, and
                 ' cleanup still runs.
@@ -192,6 +193,7 @@ Public Class SendReports
                         If mr = vbYes Then
                             Continue While
                         End If
+                        sendError = ex
                         Exit While
                     End Try
                 End While
@@ -212,12 +214,15 @@ Public Class SendReports
                 smtp.Dispose()
                 ralvinexMail.Dispose()
                 DeleteTempFiles()
+                If sendError IsNot Nothing Then
+                    Throw sendError
+                End If
             End Using
             ProgressBar1.Value = 100
             Refresh()
             ProgressBar1.Refresh()
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
