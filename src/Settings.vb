@@ -75,6 +75,7 @@ Public Class Settings
             Dim strSQL As String
 
             MyConnection = New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+            Using MyConnection
 
             MyConnection.Open()
             strSQL = "SELECT UserID FROM UserInfo"
@@ -93,6 +94,7 @@ Public Class Settings
 
             MyReader.Close()
             MyConnection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
@@ -134,6 +136,7 @@ Public Class Settings
                 intHeight = picBoxCompLogo.Image.Height()
                 If intWidth > 600 Or intHeight > 300 Then
                     MsgBox("Logo resolution must not exceed 600 x 300 pixels!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+                    picBoxCompLogo.Image.Dispose()
                     picBoxCompLogo.Image = Nothing
                     Exit Sub
                 End If
@@ -165,6 +168,7 @@ Public Class Settings
                 Dim strSQL As String
 
                 MyConnection = New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+                Using MyConnection
                 MyConnection.Open()
 
                 If isNewInfo Then ' check if it's new
@@ -182,6 +186,7 @@ Public Class Settings
                     MyCommand.Parameters.AddWithValue("@InvoiceSize", "Half Page")
                     MyCommand.ExecuteNonQuery()
                     MsgBox("Company Information saved!", MsgBoxStyle.Information, "Ixrodor - Point of Sale")
+                    isNewInfo = False
                 Else
 
                     strSQL = "UPDATE CompanyInfo SET CompanyName = @CompanyName, City = @City, Address = @Address, Contact1 = @Contact1, Contact2 = @Contact2, FaxNumber = @FaxNumber, Email = @Email, Logo = @Logo, Website = @Website WHERE CompanyID = 1"
@@ -200,6 +205,7 @@ Public Class Settings
                 End If
 
                 MyConnection.Close()
+                End Using
 
                 DisableTextBoxes()
             Else
@@ -390,6 +396,7 @@ Public Class Settings
 
                 MyConnection.ConnectionString = My.Settings.dbRalviNexConnectionString
                 MyCommand.Connection = MyConnection
+                Using MyConnection
                 MyConnection.Open()
 
                 strSQL = "SELECT * FROM UserInfo WHERE UserID = " & intSelUserID
@@ -410,13 +417,15 @@ Public Class Settings
 
                 MyReader.Close()
                 MyConnection.Close()
+                End Using
 
                 btnSaveUser.Text = "Update"
                 lblHeadUser.Text = "Update User Info"
                 editUser = True
             End If
         Catch ex As Exception
-
+            MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+            ClearUserInfoFields()
         End Try
     End Sub
 
@@ -448,6 +457,7 @@ Public Class Settings
 
             MyConnection.ConnectionString = My.Settings.dbRalviNexConnectionString
             MyCommand.Connection = MyConnection
+            Using MyConnection
             MyConnection.Open()
 
             ' save invoice size in database table
@@ -456,10 +466,11 @@ Public Class Settings
             MyCommand.Parameters.AddWithValue("@InvoiceSize", If(size, ""))
             MyCommand.ExecuteNonQuery()
             MyConnection.Close()
+            End Using
 
             MsgBox("Invoice size changed to " + size, MsgBoxStyle.Information, "Ixrodor - Point of Sale")
         Catch ex As Exception
-
+            MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
     End Sub
 
@@ -467,6 +478,7 @@ Public Class Settings
         Dim MyConnection As New OleDbConnection
         Dim MyCommand As New OleDbCommand
         Dim strSQL As String
+        Try
         MyConnection.ConnectionString = My.Settings.dbRalviNexConnectionString
         MyCommand.Connection = MyConnection
         MyConnection.Open()
@@ -479,6 +491,11 @@ Public Class Settings
         MyConnection.Close()
 
         MsgBox("Invoice note changed", MsgBoxStyle.Information, "Ixrodor - Point of Sale")
+        Catch ex As Exception
+            MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+        Finally
+            MyConnection.Dispose()
+        End Try
 
     End Sub
 
