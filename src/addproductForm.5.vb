@@ -12,8 +12,8 @@ Partial Public Class addproductForm
     Private Sub DisplaySoldProdInfo(ByVal prodID As String, ByVal invoiceID As Integer)
         Dim cmd As OleDbCommand
         Dim cmd1 As OleDbCommand
-        Dim conn As OleDbConnection
-        Dim reader As OleDbDataReader
+        Dim conn As OleDbConnection = Nothing
+        Dim reader As OleDbDataReader = Nothing
         Dim sel As String
         Dim cid As String
         Dim vendID As String
@@ -201,6 +201,9 @@ Partial Public Class addproductForm
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString, vbExclamation, "Ixrodor - Point of Sale")
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
     End Sub
@@ -256,8 +259,8 @@ Partial Public Class addproductForm
         Dim invID As Integer
         Dim bidID As Integer
         Dim cmd As OleDbCommand
-        Dim conn As OleDbConnection
-        Dim reader As OleDbDataReader
+        Dim conn As OleDbConnection = Nothing
+        Dim reader As OleDbDataReader = Nothing
         Dim sel As String
 
         Try
@@ -394,6 +397,9 @@ Partial Public Class addproductForm
             checkWrQty = True
         Catch ex As Exception
             MsgBox(ex.ToString, vbExclamation, "Ixrodor - Point of Sale")
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
@@ -511,6 +517,7 @@ Partial Public Class addproductForm
                     End If
                 ElseIf TabControl1.SelectedIndex = 3 Then
                     If row.Cells(0).Value.ToString().Equals(pID) Or row.Cells(10).Value.ToString().Equals(pID) Then
+                        gv.CurrentCell = row.Cells(0)
                         gv.ClearSelection()
                         gvRowIndex = row.Index
                         row.Selected = True
