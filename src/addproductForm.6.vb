@@ -175,6 +175,7 @@ Partial Public Class addproductForm
         prodComp = False
         Dim strCustSql As String
         con.Open()
+        Try
 
         strCustSql = "SELECT ProductCompany FROM ProductCompany"
         CustCmd = New OleDbCommand(strCustSql, con)
@@ -212,7 +213,9 @@ Partial Public Class addproductForm
             CustCmd.Parameters.AddWithValue("?", product)
             CustCmd.ExecuteNonQuery()
         End If
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 #Region "Select/Edit Row in DataGridViews"
@@ -276,9 +279,9 @@ Partial Public Class addproductForm
     ''' in the database.
     ''' </summary>
     Private Sub InsertOrders(ByVal prodID As Integer)
+        Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
         Try
             Dim cmd As OleDbCommand
-            Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
             Dim strSql As String
             Dim strQuery As String
             Dim partyId As Integer
@@ -451,6 +454,8 @@ Partial Public Class addproductForm
             cmd.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+        Finally
+            con.Close()
         End Try
     End Sub
 #End Region
