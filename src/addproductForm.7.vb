@@ -28,7 +28,8 @@ Partial Public Class addproductForm
                 ' 2. The count must equal Quantity, e.g. Quantity 3 needs three serials.
                 sec = serial.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                 verifyNo = True
-                If sec.Length = Convert.ToInt32(fldQuantity.Text) Then
+                Dim reqQty As Integer
+                If Integer.TryParse(fldQuantity.Text, reqQty) AndAlso sec.Length = reqQty Then
                     proceed = True
                 Else
                     proceed = False
@@ -120,6 +121,8 @@ Partial Public Class addproductForm
                         End If
                     Catch ex As Exception
                         MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+                    Finally
+                        If dbCon.Connection IsNot Nothing Then dbCon.Connection.Close()
                     End Try
                     ' This runs whether or not the Try succeeded. The lists are reloaded and the
                     ' fields are cleared even after an error message.
@@ -268,7 +271,12 @@ Partial Public Class addproductForm
                 ElseIf TabControl1.SelectedIndex = 3 Then
                 ElseIf TabControl1.SelectedIndex = 4 Then
                     CheckItem(dgvWrntyProd)
-                    DisplayWrntyProdInfo(Convert.ToInt32(fldProdSearch.Text))
+                    Dim wrSearchId As Integer
+                    If Integer.TryParse(fldProdSearch.Text, wrSearchId) Then
+                        DisplayWrntyProdInfo(wrSearchId)
+                    Else
+                        MsgBox("Please enter a valid Product ID or Serial No.!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+                    End If
                 End If
             Else
                 MsgBox("Enter Product ID to continue!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
@@ -381,6 +389,7 @@ Partial Public Class addproductForm
     End Sub
 
     Private Sub btnUpdateWarranty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateWarranty.Click
+        Dim dbCon As OleDbConnection = Nothing
         Try
             If fldWrProdId.Text = "" Then
                 MsgBox("Select Item to Update warranty!", MsgBoxStyle.Exclamation, "Ixrodor- Point of Sale")
@@ -389,7 +398,7 @@ Partial Public Class addproductForm
             ' Cell 7 of the warranty grid is read as the BridgeID, so the grid's column order must
             ' keep it there.
             Dim bridgeID As Integer = Convert.ToInt32(dgvWrntyProd.CurrentRow.Cells(7).Value)
-            Dim dbCon As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+            dbCon = New OleDbConnection(My.Settings.dbRalviNexConnectionString)
             dbCon.Open()
             ' The warranty status moves from empty or Not Sent to Sent, then Received, then
             ' Delivered. Each stored status is taken from a radio button's Text, so these compared
@@ -456,6 +465,8 @@ Partial Public Class addproductForm
             dbCon.Close()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+        Finally
+            If dbCon IsNot Nothing Then dbCon.Close()
         End Try
     End Sub
 
