@@ -142,7 +142,7 @@ Partial Public Class addproductForm
             ' of that invoice, then reads the customer.
             If fldInvoiceNum.Text <> "" Then
                 Dim invoiceID As Integer
-                invoiceID = Convert.ToInt32(fldInvoiceNum.Text)
+                If Not Integer.TryParse(fldInvoiceNum.Text, invoiceID) Then Exit Sub
                 Me.InvoiceProductIDTableAdapter.Fill(Me.DbRalviNexDataSet.InvoiceProductID, invoiceID)
 
                 Dim sqlCmd1 As New OleDbCommand
@@ -155,8 +155,10 @@ Partial Public Class addproductForm
                 Dim sqlExec As String = "SELECT CustomerID, CustomerName FROM SaleInvoice WHERE InvoiceID = " & invoiceID
                 sqlCmd1.CommandText = sqlExec
                 sqlRead = sqlCmd1.ExecuteReader()
-                ' If several rows match, the last one read wins. If none match, custID and
-                ' custName keep the values from the previous lookup.
+                ' If several rows match, the last one read wins. If none match, custID is 0 and
+                ' custName is empty.
+                custID = 0
+                custName = ""
                 Do While sqlRead.Read
                     custID = Convert.ToInt32(sqlRead(0).ToString())
                     custName = sqlRead(1).ToString()
