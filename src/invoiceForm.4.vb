@@ -3,6 +3,7 @@ Partial Public Class invoiceForm
     Inherits System.Windows.Forms.Form
 
     Private Sub dataEntry_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dataEntry.KeyPress
+        Dim con As OleDbConnection = Nothing
         Try
             If e.KeyChar = vbCr Then
                 If dataEntry.Text <> "" Then
@@ -11,7 +12,7 @@ Partial Public Class invoiceForm
                     Dim SerialNoExists As Boolean = False
                     isSerialized = False
 
-                    Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
+                    con = New OleDbConnection(My.Settings.dbRalviNexConnectionString)
                     Dim cmd As New OleDbCommand
                     Dim query As String
                     cmd.Connection = con
@@ -143,6 +144,7 @@ Partial Public Class invoiceForm
                 End If
             End If
         Catch ex As Exception
+            If con IsNot Nothing Then con.Close()
             ' Any failure in the lookup, including a conversion of the typed text, ends with the
             ' same prompt.
             MsgBox("Please enter a valid Product ID or Serial Number to continue!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
@@ -338,7 +340,7 @@ Partial Public Class invoiceForm
 
     Private Sub fldDisAmount_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fldDisAmount.TextChanged
         On Error Resume Next
-        If fldDisAmount.Text <> "" And Convert.ToDouble(fldDisAmount.Text) > 0 Then
+        If fldDisAmount.Text <> "" AndAlso Convert.ToDouble(fldDisAmount.Text) > 0 Then
             discount = Convert.ToDouble(fldDisAmount.Text)
             ' For example, total 200 and discount 15 give newTotal 185, shown as 185.00.
             newTotal = total - discount
@@ -414,6 +416,7 @@ Partial Public Class invoiceForm
                         cmd.Dispose()
                     Else
                         DataGridView2.CurrentRow.Cells(0).Value = False
+                        con.Close()
                         MsgBox("You cannot select more products than the quantity specified!", MsgBoxStyle.Information, "Ixrodor - Point of Sale")
                     End If
                 End If
@@ -474,6 +477,7 @@ Partial Public Class invoiceForm
             dreader.Close()
             con.Close()
         Else
+            con.Close()
         End If
     End Sub
 
@@ -603,10 +607,9 @@ Partial Public Class invoiceForm
     End Sub
 
     Private Sub DataGridView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView1.KeyPress
-        ' KeyPress carries characters, so each Keys value is compared as a character code.
-        ' Keys.Delete equals '.', which lets a decimal point through. Keys.Up, Down, PageDown and
-        ' PageUp equal '&', '(', '"' and '!', and Keys.Back is the backspace character.
-        If Char.IsDigit(e.KeyChar) OrElse e.KeyChar = Convert.ToChar(Keys.Delete) OrElse e.KeyChar = Convert.ToChar(Keys.Back) OrElse e.KeyChar = Convert.ToChar(Keys.Up) OrElse e.KeyChar = Convert.ToChar(Keys.Down) OrElse e.KeyChar = Convert.ToChar(Keys.PageDown) OrElse e.KeyChar = Convert.ToChar(Keys.PageUp) Then
+        ' KeyPress carries characters, so digits, the decimal point and the backspace character
+        ' are let through.
+        If Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "."c OrElse e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
