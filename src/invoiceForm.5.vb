@@ -42,12 +42,12 @@ Partial Public Class invoiceForm
         If comboBoxProdMode.SelectedIndex = 0 Then
             rbtnCustWalkin.Checked = True
         ElseIf comboBoxProdMode.SelectedIndex = 1 Then
-            ' Bound here without a fill. The VendorInfo table is filled only when
-            ' rbtnCustReg_CheckedChanged runs, and that only happens if the button was not already
-            ' checked.
+            ' Bound and filled here, because rbtnCustReg_CheckedChanged does not run if the button
+            ' was already checked.
             fldCustomerName.DataSource = VendorInfoBindingSource
             fldCustomerName.ValueMember = "CID"
             fldCustomerName.DisplayMember = "CompanyName"
+            Me.VendorInfoTableAdapter.FillBy(Me.DbRalviNexDataSet.VendorInfo)
             fldCustomerName.Refresh()
 
             lblCustVendor.Text = "Vendor"
@@ -199,7 +199,7 @@ Partial Public Class invoiceForm
             Else
                 dataEntry.Select()
             End If
-        ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Up Then
+        ElseIf e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
             ChangeComboBoxIndex(fldCustomerName)
             fldCustomerName.DroppedDown = True
         End If
@@ -311,8 +311,10 @@ Partial Public Class invoiceForm
         ' PageDown move between the grids and the discount field.
         If e.KeyCode = Keys.U Then
             UpdatePrice()
-        ElseIf e.KeyCode = Keys.S Then
-            If DataGridView2.CurrentRow.Cells(0).Value Then
+        ElseIf e.KeyCode = Keys.S AndAlso DataGridView2.CurrentRow IsNot Nothing Then
+            If IsDBNull(DataGridView2.CurrentRow.Cells(0).Value) Then
+                DataGridView2.CurrentRow.Cells(0).Value = True
+            ElseIf DataGridView2.CurrentRow.Cells(0).Value Then
                 DataGridView2.CurrentRow.Cells(0).Value = False
             ElseIf Not DataGridView2.CurrentRow.Cells(0).Value Then
                 DataGridView2.CurrentRow.Cells(0).Value = True
