@@ -217,6 +217,7 @@ Public Class ReportViewerAccounts
 
         ' If neither button is checked, Item(0) throws here on the worker thread, and the
         ' completion handler reports it.
+        If Me.MyProcess IsNot Nothing Then Me.MyProcess.Dispose()
         Me.MyProcess = New Process
 
         With MyProcess

@@ -528,6 +528,7 @@ Public Class ReportViewerCredit
                 exportReportObjSales.PrintReport(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, "iPOS - Cash Credit Invoices Daily", "SalesInvoiceReportDaily", "Word", "MS Word Document", ".doc")
 
             End If
+            If MyProcess IsNot Nothing Then MyProcess.Dispose()
             MyProcess = New Process()
 
             MyProcess.StartInfo.CreateNoWindow = False

@@ -149,6 +149,7 @@ Public Class ReportViewerExpenses
         subTitle = "iPOS - Expenses"
         jnk.PrintReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
 
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New System.Diagnostics.Process()
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"

@@ -597,6 +597,7 @@ Public Class ReportViewerLedger
 
         ' The report is written to a file and opened through the shell "open" verb. The process is
         ' kept in a field so that closing the form can shut its window and delete the file.
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New Process
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"

@@ -237,6 +237,7 @@ Public Class ReportViewerProfitLoss
 
         ' Opens the printed file with its default application and keeps the process so CloseFile
         ' can shut it.
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New Process
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"

@@ -573,6 +573,7 @@ Public Class ReportViewerSales
                 obj.PrintReport(Me.dbRalviNexDataSet.SaleCreditInvoiceDaily, ReportName, "SalesInvoiceReportDaily", "Word", "MS Word Document", ".doc")
             End If
 
+            If MyProcess IsNot Nothing Then MyProcess.Dispose()
             MyProcess = New Process
             MyProcess.StartInfo.CreateNoWindow = False
             MyProcess.StartInfo.Verb = "open"
