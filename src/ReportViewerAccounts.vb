@@ -75,10 +75,10 @@ Public Class ReportViewerAccounts
     Private Sub CloseFile()
         Try
 
-            ' Gives the opened process up to one second to exit before its main window is asked to
-            ' close.
-            MyProcess.WaitForExit(1000)
+            ' Asks the opened process to close its main window, then gives it up to one second to
+            ' exit.
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
 

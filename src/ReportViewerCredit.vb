@@ -62,14 +62,14 @@ Public Class ReportViewerCredit
         Next
     End Sub
     ''' <summary>
-    ''' Waits up to 1000 ms for the opened report to exit, then asks it to close its main window
+    ''' Asks the opened report to close its main window, then waits up to 1000 ms for it to exit
     ''' before releasing the handle. When nothing was printed MyProcess is Nothing, and the
     ''' resulting exception is absorbed by the Catch.
     ''' </summary>
     Private Sub CloseFile()
         Try
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception

@@ -42,10 +42,10 @@ Public Class ReportViewerExpenses
 
     Private Sub CloseFile()
         Try
-            ' Waits up to one second, then asks the viewer opened by Print to close. MyProcess is
+            ' Asks the viewer opened by Print to close, then waits up to one second. MyProcess is
             ' Nothing if Print was never used, and the resulting exception is swallowed here.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception

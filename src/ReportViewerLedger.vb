@@ -80,8 +80,8 @@ Public Class ReportViewerLedger
     ''' </summary>
     Private Sub CloseFile()
         Try
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
 

@@ -16,10 +16,10 @@ Public Class ReportViewerProfitLoss
     ''' </summary>
     Private Sub CloseFile()
         Try
-            ' Gives the opened document up to 1000 ms to exit before its main window is asked to
-            ' close.
-            MyProcess.WaitForExit(1000)
+            ' Asks the opened document to close its main window, then gives it up to 1000 ms to
+            ' exit.
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception

@@ -4,10 +4,10 @@ Public Class ReportViewerStock
 
     Private Sub CloseFile()
         Try
-            ' Waits up to 1000 ms for the opened viewer before asking it to close. If nothing was
+            ' Asks the opened viewer to close, then waits up to 1000 ms for it. If nothing was
             ' printed, MyProcess is Nothing and the exception is swallowed.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception

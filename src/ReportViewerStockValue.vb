@@ -25,8 +25,8 @@ Public Class ReportViewerStockValue
         Try
             ' MyProcess is set only by btnPrint_Click. If nothing was printed, the call fails on
             ' Nothing and the Catch swallows the error.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception

@@ -13,8 +13,8 @@ Public Class ReportViewerWarranty
         Try
             ' MyProcess is set only by Print, so it is Nothing if Print was never used; the empty
             ' Catch absorbs that and any other failure.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception
