@@ -32,7 +32,7 @@ Public Class ReportViewerExpenses
         Dim current As DataGridViewCell = dgvExpenses.Rows(rowIndex).Cells(colIndex)
         Dim above As DataGridViewCell = dgvExpenses.Rows(rowIndex - 1).Cells(colIndex)
 
-        If (current.Value = above.Value) OrElse (Not current.Value Is Nothing AndAlso Not above.Value Is Nothing AndAlso _
+        If Object.Equals(current.Value, above.Value) OrElse (Not current.Value Is Nothing AndAlso Not above.Value Is Nothing AndAlso _
                 current.Value.ToString() = above.Value.ToString()) Then
             Return True
         Else

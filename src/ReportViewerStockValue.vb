@@ -186,7 +186,7 @@ Public Class ReportViewerStockValue
         Dim currentCell As DataGridViewCell = dgvInventory.Rows(rowIndex).Cells(colIndex)
         Dim previousCell As DataGridViewCell = dgvInventory.Rows(rowIndex - 1).Cells(colIndex)
 
-        If Not (currentCell.Value = previousCell.Value) AndAlso (currentCell.Value Is Nothing OrElse previousCell.Value Is Nothing OrElse currentCell.Value.ToString <> previousCell.Value.ToString) Then
+        If Not Object.Equals(currentCell.Value, previousCell.Value) AndAlso (currentCell.Value Is Nothing OrElse previousCell.Value Is Nothing OrElse currentCell.Value.ToString <> previousCell.Value.ToString) Then
             Return False
         Else
             Return True
