@@ -27,9 +27,8 @@ Public Class ReportViewerAccounts
             Next
         End If
         ' With the invariant culture the separators stay comma and dot whatever the machine
-        ' locale; 1234.5 shows as "1,234.50" and 5 as "05.00", since "0,0" asks for at least two
-        ' integer digits.
-        lblAmount.Text = total.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+        ' locale; 1234.5 shows as "1,234.50" and 5 as "5.00".
+        lblAmount.Text = total.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
     End Sub
     Private Sub LoadAmountRecieveableReport()
         Dim total As Double = 0
@@ -46,7 +45,7 @@ Public Class ReportViewerAccounts
                 total += Convert.ToDouble(row.Cells(2).Value)
             Next
         End If
-        lblAmount.Text = total.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+        lblAmount.Text = total.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
     End Sub
     Private Sub ExportPayableReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
 

@@ -12,9 +12,9 @@ Public Class ReportViewerExpenses
         For Each row As DataGridViewRow In dgvExpenses.Rows
             total = total + Convert.ToDouble(row.Cells(2).Value)
         Next
-        ' Invariant culture keeps comma grouping and a dot decimal on any machine. The two integer
-        ' zeros force at least two digits: 1234.5 shows as 1,234.50 and 5 as 05.00.
-        lblAmount.Text = total.ToString("0,0.00", CultureInfo.InvariantCulture)
+        ' Invariant culture keeps comma grouping and a dot decimal on any machine: 1234.5 shows as
+        ' 1,234.50 and 5 as 5.00.
+        lblAmount.Text = total.ToString("#,0.00", CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub LoadYearlyExpenses(ByVal year As String)

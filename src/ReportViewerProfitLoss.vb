@@ -64,7 +64,7 @@ Public Class ReportViewerProfitLoss
 
         ' Invariant culture keeps "," as the group separator and "." as the decimal point whatever
         ' the system locale is.
-        lblAmount.Text = profit.ToString("0,0.00", CultureInfo.InvariantCulture)
+        lblAmount.Text = profit.ToString("#,0.00", CultureInfo.InvariantCulture)
 
         ' A total of exactly zero is shown in red.
         If profit > 0 Then
