@@ -305,9 +305,11 @@ Public Class ReportViewerCredit
     Private Sub SearchInvoice()
         Try
             ' IsNumeric also accepts text that Integer.Parse rejects, such as "12.5" or a number
-            ' above 2147483647. Parse then throws inside the Try and no message is shown.
+            ' above 2147483647. Parse then throws before the connection opens and its message is
+            ' shown.
             If txtSearch.Text <> "" And IsNumeric(txtSearch.Text) = True Then
                 Dim invFound As Boolean 'let's check if invoice number input has a data in database
+                Dim invoiceID As Integer = Integer.Parse(txtSearch.Text)
                 Dim myConn As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
                 myConn.Open()
                 ' OleDb binds parameters by position to each ?, so the name given below is only a
@@ -315,7 +317,7 @@ Public Class ReportViewerCredit
                 Dim cmd As String = "SELECT InvoiceID FROM SaleInvoice WHERE IsDeposit = false AND InvoiceID = ?"
 
                 Dim myCmd As New OleDbCommand(cmd, myConn)
-                myCmd.Parameters.AddWithValue("@InvoiceID", Integer.Parse(txtSearch.Text))
+                myCmd.Parameters.AddWithValue("@InvoiceID", invoiceID)
                 Dim dReader As OleDbDataReader
                 dReader = myCmd.ExecuteReader
 
@@ -340,18 +342,20 @@ Public Class ReportViewerCredit
                 MsgBox("Please enter a valid invoice number to continue!", MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
             End If
         Catch ex As Exception
-            'do nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ixrodor - Point of Sale")
         End Try
     End Sub
 
     ''' <summary>
     ''' FindString does a case-insensitive prefix match from the top and returns -1 when nothing
-    ''' matches, which clears the selection. This runs from KeyDown, before the pressed key reaches
+    ''' matches, which clears the selection. The day box is matched exactly after padding to two
+    ''' digits, so typing "1" picks "01". This runs from KeyDown, before the pressed key reaches
     ''' Text, so it matches what was typed up to that key. A changed index raises
     ''' SelectedIndexChanged and reloads the grid.
     ''' </summary>
     Private Sub ChangeComboboxIndex(ByVal comboBox As ComboBox)
         Dim index As Integer = comboBox.FindString(comboBox.Text)
+        If comboBox Is comboBoxDay Then index = comboBox.FindStringExact(comboBox.Text.PadLeft(2, "0"c))
         comboBox.SelectedIndex = index
     End Sub
     Private Sub ReportViewerCredit_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -428,7 +432,7 @@ Public Class ReportViewerCredit
         ElseIf comboBoxMonth.Text <> "" And comboBoxDay.Text = "" Then
             LoadMonthlyCredits()
         Else
-            LoadYearlyCredits(Date.Today.Year)
+            LoadYearlyCredits(comboBoxYear.Text)
             'rebind chart
             Chart1.DataSource = BindingSource1
 
