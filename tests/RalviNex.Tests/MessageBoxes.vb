@@ -6,6 +6,11 @@ Module MessageBoxes
     ' Clicks the button and gives back the text of the last message box the click showed (Nothing if none);
     ' each box is closed as it appears
     Function ClickAndCloseMessageBoxes(ByVal button As Button) As String
+        Return CloseMessageBoxesDuring(AddressOf button.PerformClick)
+    End Function
+
+    ' The same for any call
+    Function CloseMessageBoxesDuring(ByVal work As Action) As String
         Dim shown As String = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
@@ -20,7 +25,7 @@ Module MessageBoxes
                 Next
             End Sub
         timer.Start()
-        button.PerformClick()
+        work()
         timer.Dispose()
         Return shown
     End Function

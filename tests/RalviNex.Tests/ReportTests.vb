@@ -120,6 +120,12 @@ Public Class ReportTests
 
         rep.MakeProfitReportMonthly("2026", "March")
         Assert.Equal(160L, Sql("SELECT FinalProfit FROM temProfitLoss WHERE ProfitDay = '05'"))
+
+        ' An amount with cents stops neither report.
+        Sql("INSERT INTO Expenses (ExpenseType, ExDate, Amount) VALUES ('Tea', '2026-03-05 09:30:00', 2.5)")
+        Assert.Null(CloseMessageBoxesDuring(Sub() rep.MakeProfitReportYearly("2026")))
+        Assert.Null(CloseMessageBoxesDuring(Sub() rep.MakeProfitReportMonthly("2026", "March")))
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM temProfitLoss"))        ' days 01 and 05
     End Sub
 
     <Fact>

@@ -93,6 +93,9 @@ Public Class SalesTests
         CType(Field(f, "fldDisAmount"), TextBox).Text = "5"
         CType(Field(f, "fldCashReceived"), TextBox).Text = "50"
         Assert.Equal("5.00", CType(Field(f, "fldBalance"), TextBox).Text)
+        CType(Field(f, "fldDisAmount"), TextBox).Text = ""          ' discount taken back, then given again
+        Assert.Equal("10.00", CType(Field(f, "fldBalance"), TextBox).Text)
+        CType(Field(f, "fldDisAmount"), TextBox).Text = "5"
         CType(Field(f, "btnSave"), Button).PerformClick()
         f.Dispose()
 
@@ -196,6 +199,7 @@ Public Class SalesTests
         Dim deposit As Form = Application.OpenForms.Cast(Of Form)().Single(Function(w) w.Name = "DepositForm")
         CType(Field(deposit, "fldAmount"), TextBox).Text = "300"
         CType(Field(deposit, "fldNarration"), TextBox).Text = "Advance"
+        CType(Field(deposit, "chkPayCash"), CheckBox).Checked = True
         CType(Field(deposit, "BtnSavee"), Button).PerformClick()
         deposit.Dispose()
         Application.DoEvents()
@@ -209,6 +213,7 @@ Public Class SalesTests
         f.Dispose()
 
         Assert.Equal(True, Sql("SELECT IsDeposit FROM SaleInvoice WHERE InvoiceID = 1"))
+        Assert.Equal(300.0, Sql("SELECT Balance FROM SaleInvoice WHERE InvoiceID = 1"))    ' cash paid to the customer
         Assert.Equal("Walk In", Sql("SELECT CustomerName FROM SaleInvoice WHERE InvoiceID = 2"))
         Assert.Equal(2L, Sql("SELECT InvoiceID FROM BridgeProductInvoice WHERE ProductID = 3"))
         Assert.Contains("Invoice No. '2' Saved", messages.Last())
