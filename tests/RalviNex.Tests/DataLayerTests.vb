@@ -33,7 +33,7 @@ Module DataLayerDb
         Return String.Join("|", table.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", cols.Select(Function(c) Convert.ToString(r(c), CultureInfo.InvariantCulture)))))
     End Function
 
-    ' invoiceForm.3.vb:67 (the invoice header); the balance is what the form shows.
+    ' invoiceForm.LoadAndInsert.vb:67 (the invoice header); the balance is what the form shows.
     Function Sale(ByVal at As Date, ByVal name As String, ByVal customerID As Integer, ByVal total As Double, ByVal disAmount As Double, ByVal cash As Double) As Integer
         Return Exec("INSERT INTO SaleInvoice (InvoiceDate, CustomerName, CustomerID, City, ContactNo, Narration, TotalAmount, Discount, CashReceived, Balance)" & _
                     " VALUES ('" & at & "', ?, " & customerID & ", ?, ?, ?, " & _
@@ -46,7 +46,7 @@ Module DataLayerDb
              " VALUES (?, ?, ?, ?, 0, 0, ?, 0-?, true)", CStr(at), name, customerID, "Deposit", amount, amount)
     End Sub
 
-    ' addproductForm.7.vb:68 (product), addproductForm.6.vb:345 and :420 (a batch without warranty and its ledger debit).
+    ' addproductForm.ControlEvents.vb:68 (product), addproductForm.LoadSelectAndSave.vb:345 and :420 (a batch without warranty and its ledger debit).
     Function Purchase(ByVal name As String, ByVal company As String, ByVal at As Date, ByVal price As Double, ByVal quantity As Double, ByVal vendorID As Integer) As Integer()
         Dim prodID As Integer = Exec("insert into ProductDetails (ProductName, ProductCompany, ProductModel, OtherDetails) values(@ProductName, @ProductCompany, @ProductModel, @OtherDetails)", name, company, "M", "")
         Dim orderID As Integer = Exec("INSERT INTO Orders (ProductID, VendorID, VendorInvoiceNo, PurchaseDate, PurchasePrice, Quantity," & _
@@ -57,7 +57,7 @@ Module DataLayerDb
         Return {prodID, orderID}
     End Function
 
-    ' invoiceForm.3.vb:219 and :224: the batch is lowered and the invoice line written.
+    ' invoiceForm.LoadAndInsert.vb:219 and :224: the batch is lowered and the invoice line written.
     Sub SellFrom(ByVal invoiceID As Integer, ByVal at As Date, ByVal batch As Integer(), ByVal have As Integer, ByVal qty As Integer)
         Exec("UPDATE Orders SET Quantity = " & have - qty & " WHERE ProductID = " & batch(0) & " AND OrderID = " & batch(1))
         Exec("insert into BridgeProductInvoice (ProductID, InvoiceID, OrderID, Quantity, SaleDate, SalePrice, UserID) values (" & batch(0) & ", " & invoiceID _
