@@ -137,7 +137,7 @@ Public Class ReportViewerExpenses
     End Sub
 
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -145,9 +145,9 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.PrintReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
+        expRep.PrintReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
 
         If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New System.Diagnostics.Process()
@@ -159,7 +159,7 @@ Public Class ReportViewerExpenses
     End Sub
 
     Private Sub btnToExcel_Click(sender As System.Object, e As System.EventArgs) Handles btnToExcel.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -167,13 +167,13 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
+        expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
     End Sub
 
     Private Sub btnToWord_Click(sender As System.Object, e As System.EventArgs) Handles btnToWord.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -181,13 +181,13 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
+        expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
     End Sub
 
     Private Sub btnToPdf_Click(sender As System.Object, e As System.EventArgs) Handles btnToPdf.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -195,8 +195,8 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "PDF", "PDF Document", ".pdf")
+        expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "PDF", "PDF Document", ".pdf")
     End Sub
 End Class
