@@ -437,7 +437,7 @@ Partial Public Class invoiceForm
         fldCity.Enabled = True
         fldContactNo.Text = ""
         fldCity.Text = ""
-        Dim prodMode As Integer
+        Dim partyID As Integer
         Dim cmd As New OleDbCommand
         Dim con As New OleDbConnection(My.Settings.dbRalviNexConnectionString)
         cmd = New OleDbCommand
@@ -448,8 +448,8 @@ Partial Public Class invoiceForm
         ' Mode 0 reads the Customers table and mode 1 reads VendorInfo, both only for a registered
         ' customer. The selected value is converted to Integer before it goes into the query text.
         If comboBoxProdMode.SelectedIndex = 0 And rbtnCustReg.Checked = True Then
-            prodMode = Convert.ToInt32(fldCustomerName.SelectedValue)
-            query = "SELECT Contact, City FROM Customers WHERE CustomerID = " & prodMode
+            partyID = Convert.ToInt32(fldCustomerName.SelectedValue)
+            query = "SELECT Contact, City FROM Customers WHERE CustomerID = " & partyID
             cmd.CommandText = query
             Dim dreader As OleDbDataReader = cmd.ExecuteReader
             While dreader.Read
@@ -463,8 +463,8 @@ Partial Public Class invoiceForm
             dreader.Close()
             con.Close()
         ElseIf comboBoxProdMode.SelectedIndex = 1 And rbtnCustReg.Checked = True Then
-            prodMode = Convert.ToInt32(fldCustomerName.SelectedValue)
-            query = "SELECT fldOwnerMobile, fldCity FROM VendorInfo WHERE CID = " & prodMode
+            partyID = Convert.ToInt32(fldCustomerName.SelectedValue)
+            query = "SELECT fldOwnerMobile, fldCity FROM VendorInfo WHERE CID = " & partyID
             cmd.CommandText = query
             Dim dreader As OleDbDataReader = cmd.ExecuteReader
             While dreader.Read
