@@ -27,9 +27,8 @@ Public Class ReportViewerAccounts
             Next
         End If
         ' With the invariant culture the separators stay comma and dot whatever the machine
-        ' locale; 1234.5 shows as "1,234.50" and 5 as "05.00", since "0,0" asks for at least two
-        ' integer digits.
-        lblAmount.Text = total.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+        ' locale; 1234.5 shows as "1,234.50" and 5 as "5.00".
+        lblAmount.Text = total.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
     End Sub
     Private Sub LoadAmountRecieveableReport()
         Dim total As Double = 0
@@ -46,7 +45,7 @@ Public Class ReportViewerAccounts
                 total += Convert.ToDouble(row.Cells(2).Value)
             Next
         End If
-        lblAmount.Text = total.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+        lblAmount.Text = total.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
     End Sub
     Private Sub ExportPayableReport(ByVal rdlcName As String, ByVal reportFormat As String, ByVal reportFilter As String, ByVal reportExt As String)
 
@@ -75,10 +74,10 @@ Public Class ReportViewerAccounts
     Private Sub CloseFile()
         Try
 
-            ' Gives the opened process up to one second to exit before its main window is asked to
-            ' close.
-            MyProcess.WaitForExit(1000)
+            ' Asks the opened process to close its main window, then gives it up to one second to
+            ' exit.
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
 
@@ -215,8 +214,9 @@ Public Class ReportViewerAccounts
 
         End If
 
-        ' If neither button is checked, Item(0) throws here on the worker thread, and no
-        ' completion handler is attached to report it.
+        ' If neither button is checked, Item(0) throws here on the worker thread, and the
+        ' completion handler reports it.
+        If Me.MyProcess IsNot Nothing Then Me.MyProcess.Dispose()
         Me.MyProcess = New Process
 
         With MyProcess
@@ -226,6 +226,12 @@ Public Class ReportViewerAccounts
             .StartInfo.FileName = PubVar.listReportPath.Item(0)
             .Start()
         End With
+    End Sub
+
+    Private Sub bWorker_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bWorker.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Cannot print report! " & e.Error.Message, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
+        End If
     End Sub
 
     Private Sub dgvAccRpt_CellMouseEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvAccRpt.CellMouseEnter

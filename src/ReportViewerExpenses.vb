@@ -12,9 +12,9 @@ Public Class ReportViewerExpenses
         For Each row As DataGridViewRow In dgvExpenses.Rows
             total = total + Convert.ToDouble(row.Cells(2).Value)
         Next
-        ' Invariant culture keeps comma grouping and a dot decimal on any machine. The two integer
-        ' zeros force at least two digits: 1234.5 shows as 1,234.50 and 5 as 05.00.
-        lblAmount.Text = total.ToString("0,0.00", CultureInfo.InvariantCulture)
+        ' Invariant culture keeps comma grouping and a dot decimal on any machine: 1234.5 shows as
+        ' 1,234.50 and 5 as 5.00.
+        lblAmount.Text = total.ToString("#,0.00", CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub LoadYearlyExpenses(ByVal year As String)
@@ -32,7 +32,7 @@ Public Class ReportViewerExpenses
         Dim current As DataGridViewCell = dgvExpenses.Rows(rowIndex).Cells(colIndex)
         Dim above As DataGridViewCell = dgvExpenses.Rows(rowIndex - 1).Cells(colIndex)
 
-        If (current.Value = above.Value) OrElse (Not current.Value Is Nothing AndAlso Not above.Value Is Nothing AndAlso _
+        If Object.Equals(current.Value, above.Value) OrElse (Not current.Value Is Nothing AndAlso Not above.Value Is Nothing AndAlso _
                 current.Value.ToString() = above.Value.ToString()) Then
             Return True
         Else
@@ -42,10 +42,10 @@ Public Class ReportViewerExpenses
 
     Private Sub CloseFile()
         Try
-            ' Waits up to one second, then asks the viewer opened by Print to close. MyProcess is
+            ' Asks the viewer opened by Print to close, then waits up to one second. MyProcess is
             ' Nothing if Print was never used, and the resulting exception is swallowed here.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception
@@ -137,7 +137,7 @@ Public Class ReportViewerExpenses
     End Sub
 
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -145,10 +145,11 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.PrintReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
+        expRep.PrintReport(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
 
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New System.Diagnostics.Process()
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"
@@ -158,7 +159,7 @@ Public Class ReportViewerExpenses
     End Sub
 
     Private Sub btnToExcel_Click(sender As System.Object, e As System.EventArgs) Handles btnToExcel.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -166,13 +167,13 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
+        expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Excel", "MS Excel Worksheet", ".xls")
     End Sub
 
     Private Sub btnToWord_Click(sender As System.Object, e As System.EventArgs) Handles btnToWord.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -180,13 +181,13 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
+        expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "Word", "MS Word Document", ".doc")
     End Sub
 
     Private Sub btnToPdf_Click(sender As System.Object, e As System.EventArgs) Handles btnToPdf.Click
-        Dim jnk As ExportReport
+        Dim expRep As ExportReport
         Dim subTitle As String
 
         If dgvExpenses.RowCount = 0 Then
@@ -194,8 +195,8 @@ Public Class ReportViewerExpenses
             Exit Sub
         End If
 
-        jnk = New ExportReport
+        expRep = New ExportReport
         subTitle = "iPOS - Expenses"
-        jnk.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "PDF", "PDF Document", ".pdf")
+        expRep.ExportReportToPdf(Me.dbRalviNexDataSet.ExpenseYearly, subTitle, "ExpenseReportMonthly", "PDF", "PDF Document", ".pdf")
     End Sub
 End Class

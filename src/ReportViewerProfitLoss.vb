@@ -16,10 +16,10 @@ Public Class ReportViewerProfitLoss
     ''' </summary>
     Private Sub CloseFile()
         Try
-            ' Gives the opened document up to 1000 ms to exit before its main window is asked to
-            ' close.
-            MyProcess.WaitForExit(1000)
+            ' Asks the opened document to close its main window, then gives it up to 1000 ms to
+            ' exit.
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception
@@ -64,7 +64,7 @@ Public Class ReportViewerProfitLoss
 
         ' Invariant culture keeps "," as the group separator and "." as the decimal point whatever
         ' the system locale is.
-        lblAmount.Text = profit.ToString("0,0.00", CultureInfo.InvariantCulture)
+        lblAmount.Text = profit.ToString("#,0.00", CultureInfo.InvariantCulture)
 
         ' A total of exactly zero is shown in red.
         If profit > 0 Then
@@ -237,6 +237,7 @@ Public Class ReportViewerProfitLoss
 
         ' Opens the printed file with its default application and keeps the process so CloseFile
         ' can shut it.
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New Process
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"

@@ -4,10 +4,10 @@ Public Class ReportViewerStock
 
     Private Sub CloseFile()
         Try
-            ' Waits up to 1000 ms for the opened viewer before asking it to close. If nothing was
+            ' Asks the opened viewer to close, then waits up to 1000 ms for it. If nothing was
             ' printed, MyProcess is Nothing and the exception is swallowed.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception
@@ -63,7 +63,7 @@ Public Class ReportViewerStock
 
         ' Two Nothing values or equal values count as repeated; otherwise values are compared by
         ' their string form, so 5 and "5" match.
-        If currentCell.Value = previousCell.Value OrElse (currentCell.Value IsNot Nothing AndAlso previousCell.Value IsNot Nothing AndAlso currentCell.Value.ToString = previousCell.Value.ToString) Then
+        If Object.Equals(currentCell.Value, previousCell.Value) OrElse (currentCell.Value IsNot Nothing AndAlso previousCell.Value IsNot Nothing AndAlso currentCell.Value.ToString = previousCell.Value.ToString) Then
             Return True
         End If
         Return False
@@ -176,6 +176,7 @@ Public Class ReportViewerStock
             Dim rp As New ExportReport
             Dim sTitle As String = "iPOS - Inventory"
             rp.PrintReport(Me.dbRalviNexDataSet.Inventory, sTitle, "StockByProduct", "Word", "MS Word Document", ".doc")
+            If MyProcess IsNot Nothing Then MyProcess.Dispose()
             MyProcess = New Diagnostics.Process
             MyProcess.StartInfo.CreateNoWindow = False
             MyProcess.StartInfo.Verb = "open"

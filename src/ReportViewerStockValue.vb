@@ -16,17 +16,17 @@ Public Class ReportViewerStockValue
             totalValue += Convert.ToDouble(dr.Cells(6).Value)
         Next
 
-        ' With this format and invariant culture, 12345.6 shows as "12,345.60". The two integer
-        ' placeholders also pad small values, so 5 shows as "05.00".
-        lblAmount.Text = totalValue.ToString("0,0.00", Globalization.CultureInfo.InvariantCulture)
+        ' With this format and invariant culture, 12345.6 shows as "12,345.60" and 5 shows as
+        ' "5.00".
+        lblAmount.Text = totalValue.ToString("#,0.00", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub CloseFile()
         Try
             ' MyProcess is set only by btnPrint_Click. If nothing was printed, the call fails on
             ' Nothing and the Catch swallows the error.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception
@@ -186,7 +186,7 @@ Public Class ReportViewerStockValue
         Dim currentCell As DataGridViewCell = dgvInventory.Rows(rowIndex).Cells(colIndex)
         Dim previousCell As DataGridViewCell = dgvInventory.Rows(rowIndex - 1).Cells(colIndex)
 
-        If Not (currentCell.Value = previousCell.Value) AndAlso (currentCell.Value Is Nothing OrElse previousCell.Value Is Nothing OrElse currentCell.Value.ToString <> previousCell.Value.ToString) Then
+        If Not Object.Equals(currentCell.Value, previousCell.Value) AndAlso (currentCell.Value Is Nothing OrElse previousCell.Value Is Nothing OrElse currentCell.Value.ToString <> previousCell.Value.ToString) Then
             Return False
         Else
             Return True
@@ -256,6 +256,7 @@ Public Class ReportViewerStockValue
         ' DeleteFile later act on that same path.
         expReport.PrintReport(DbRalviNexDataSet.StockbyProduct, header, "StockPosition", "Word", "MS Word Document", format)
 
+        If MyProcess IsNot Nothing Then MyProcess.Dispose()
         MyProcess = New Process
         MyProcess.StartInfo.CreateNoWindow = False
         MyProcess.StartInfo.Verb = "open"

@@ -13,8 +13,8 @@ Public Class ReportViewerWarranty
         Try
             ' MyProcess is set only by Print, so it is Nothing if Print was never used; the empty
             ' Catch absorbs that and any other failure.
-            MyProcess.WaitForExit(1000)
             MyProcess.CloseMainWindow()
+            MyProcess.WaitForExit(1000)
             MyProcess.Close()
             MyProcess.Dispose()
         Catch ex As Exception
@@ -89,6 +89,7 @@ Public Class ReportViewerWarranty
             Dim expRep As New ExportReport()
             Dim fName As String = "iPOS - Warranty"
             expRep.PrintReport(Me.dbRalviNexDataSet.ProdWrnty, fName, "WarrantyReport", "Word", "MS Word Document", ".doc")
+            If MyProcess IsNot Nothing Then MyProcess.Dispose()
             MyProcess = New Process()
             MyProcess.StartInfo.CreateNoWindow = False
             MyProcess.StartInfo.Verb = "open"
