@@ -46,7 +46,7 @@ Module DataLayerDb
              " VALUES (?, ?, ?, ?, 0, 0, ?, 0-?, true)", CStr(at), name, customerID, "Deposit", amount, amount)
     End Sub
 
-    ' addproductForm.ControlEvents.vb:68 (product), addproductForm.LoadSelectAndSave.vb:345 and :420 (a batch without warranty and its ledger debit).
+    ' addproductForm.ControlEvents.vb:69 (product), addproductForm.LoadSelectAndSave.vb:348 and :423 (a batch without warranty and its ledger debit).
     Function Purchase(ByVal name As String, ByVal company As String, ByVal at As Date, ByVal price As Double, ByVal quantity As Double, ByVal vendorID As Integer) As Integer()
         Dim prodID As Integer = Exec("insert into ProductDetails (ProductName, ProductCompany, ProductModel, OtherDetails) values(@ProductName, @ProductCompany, @ProductModel, @OtherDetails)", name, company, "M", "")
         Dim orderID As Integer = Exec("INSERT INTO Orders (ProductID, VendorID, VendorInvoiceNo, PurchaseDate, PurchasePrice, Quantity," & _
