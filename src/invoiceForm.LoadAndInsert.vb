@@ -235,10 +235,12 @@ Partial Public Class invoiceForm
                                         command.CommandText = sql
                                         command.ExecuteNonQuery()
 
-                                        Dim neededQty As Integer = 0
+                                        ' Without an initialiser it keeps its value from the pass
+                                        ' before, which isMatch says emptied a batch too.
+                                        Dim neededQty As Integer
                                         ' This must be worked out before qty is overwritten by the
                                         ' next batch's quantity below.
-                                        neededQty = Convert.ToInt32(r.Cells(8).Value) - qty
+                                        neededQty = If(isMatch, neededQty, Convert.ToInt32(r.Cells(8).Value)) - qty
 
                                         'Loop for Other Orders
                                         sql = "SELECT MIN(OrderID) AS MinOrderID FROM Orders WHERE ProductID = " & Convert.ToInt32(r.Cells(1).Value) & " AND Quantity>0"
@@ -266,11 +268,10 @@ Partial Public Class invoiceForm
                                             command.ExecuteNonQuery()
 
                                             ' isMatch is true only after a pass that emptied a
-                                            ' batch. In that case the batch is set to neededQty
-                                            ' instead of qty minus neededQty, and the flag is
-                                            ' cleared.
+                                            ' batch. The batch keeps qty minus neededQty either
+                                            ' way, and the flag is cleared.
                                             If isMatch Then
-                                                sql = "UPDATE Orders SET Quantity = " & neededQty & " WHERE ProductID = " & Convert.ToInt32(r.Cells(1).Value) _
+                                                sql = "UPDATE Orders SET Quantity = " & qty - neededQty & " WHERE ProductID = " & Convert.ToInt32(r.Cells(1).Value) _
                                                         & " AND OrderID = " & ordId
                                                 isMatch = False
                                             Else
