@@ -8,8 +8,9 @@ Partial Public Class invoiceForm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub InvoiceInsert()
-        ' Each statement is committed on its own because no transaction is used. A failure partway
-        ' leaves the earlier inserts and stock updates in the database.
+        ' Every statement runs in one transaction, so a failure partway undoes the earlier inserts
+        ' and stock updates.
+        Dim transaction As OleDbTransaction = Nothing
         Try
             Dim qty, ordId As Integer
             Dim reader As OleDbDataReader
@@ -22,6 +23,8 @@ Partial Public Class invoiceForm
 
             ' When isValid is false nothing is written and no message is shown.
             If isValid = True Then
+                transaction = connection.BeginTransaction()
+                command.Transaction = transaction
                 ' Read again: a deposit saved since the form loaded has taken the number shown.
                 fldInvoiceNo.Text = ReturnInvoiceNo()
 
@@ -112,6 +115,7 @@ Partial Public Class invoiceForm
                                     ' runs the statements inside this loop. The statements after
                                     ' the loop also use this new command.
                                     command = New OleDbCommand(sql, connection)
+                                    command.Transaction = transaction
                                     command.Parameters.AddWithValue("@SerialNo", reader.Item(2).ToString)
                                     command.ExecuteNonQuery()
                                     command.Parameters.Clear()
@@ -156,6 +160,7 @@ Partial Public Class invoiceForm
                                         ' A fresh command is needed again because reader2 holds
                                         ' the previous one open.
                                         command = New OleDbCommand(sql, connection)
+                                        command.Transaction = transaction
                                         command.ExecuteNonQuery()
                                     End While
                                     reader2.Close()
@@ -297,14 +302,16 @@ Partial Public Class invoiceForm
                         End If
                     Next
                 End If
+                transaction.Commit()
                 connection.Close()
                 MsgBox("Invoice No. '" & fldInvoiceNo.Text & "' Saved" & Environment.NewLine _
                            & "Customer Name: " & fldCustomerName.Text, MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "Ixrodor - Point of Sale")
             Else
             End If
         Catch ex As Exception
-            ' Every failure ends here with the full exception text. The work already done is not
+            ' Every failure ends here with the full exception text, and the work already done is
             ' undone.
+            If transaction IsNot Nothing Then transaction.Rollback()
             MsgBox(ex.ToString(), MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Ixrodor - Point of Sale")
         End Try
     End Sub
