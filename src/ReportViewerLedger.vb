@@ -217,13 +217,13 @@ Public Class ReportViewerLedger
             ' the two fixed column names set above, and both places must name the same column or
             ' the query fails.
             str_Sql = "SELECT L1.InvoiceID AS LedgerID, L1.CustomerID, " & Flg & ", L1.InvoiceDate AS LedDate, L1.Narration, L1.TotalAmount - L1.Discount AS Debit, L1.CashReceived AS Credit FROM SaleInvoice L1 LEFT JOIN Customers ON L1.CustomerID = Customers.CustomerID " & _
-                            "WHERE (L1.CustomerID = ?) AND (L1.InvoiceDate >= ?) AND (L1.InvoiceDate <= ?) " & _
+                            "WHERE (L1.CustomerID = ?) AND (L1.InvoiceDate >= ?) AND (L1.InvoiceDate < ?) " & _
                             "GROUP BY L1.InvoiceID, L1.TotalAmount - L1.Discount, L1.CashReceived, L1.CustomerID, " & Flg & ", L1.InvoiceDate, L1.Narration ORDER BY L1.InvoiceDate"
             OleDb_Cmd1.CommandText = str_Sql
             OleDb_Cmd1.Parameters.Clear()
             OleDb_Cmd1.Parameters.AddWithValue("@CustomerID", Id)
             OleDb_Cmd1.Parameters.Add("@StartDate", OleDb.OleDbType.Date).Value = fldStartDate.Value.Date
-            OleDb_Cmd1.Parameters.Add("@EndDate", OleDb.OleDbType.Date).Value = fldEndDate.Value.AddDays(1)
+            OleDb_Cmd1.Parameters.Add("@EndDate", OleDb.OleDbType.Date).Value = fldEndDate.Value.Date.AddDays(1)
             OleDb_Dr = OleDb_Cmd1.ExecuteReader()
             Do While OleDb_Dr.Read()
                 Dim Customer As String = OleDb_Dr.Item(2).ToString
@@ -355,7 +355,7 @@ Public Class ReportViewerLedger
 
             str_Sql = "SELECT L1.LedgerID, L1.VenderID, VendorInfo.CompanyName, L1.LedgerDate AS LedDate, " & _
                             " L1.Narration, L1.Debit, L1.Credit FROM Ledger AS L1 LEFT JOIN VendorInfo ON VendorInfo.CID = L1.VenderID " & _
-                            "WHERE L1.VenderID = ? AND (L1.LedgerDate >= ? AND L1.LedgerDate <= ?) " & _
+                            "WHERE L1.VenderID = ? AND (L1.LedgerDate >= ? AND L1.LedgerDate < ?) " & _
                             "GROUP BY L1.LedgerID, L1.Debit, L1.Credit, L1.VenderID, VendorInfo.CompanyName, L1.LedgerDate, L1.Narration " & _
                             "ORDER BY L1.LedgerDate"
             OleDb_Cmd1.Connection = OleDb_Con
@@ -363,7 +363,7 @@ Public Class ReportViewerLedger
             OleDb_Cmd1.Parameters.Clear()
             OleDb_Cmd1.Parameters.AddWithValue("@VenderID", Id)
             OleDb_Cmd1.Parameters.Add("@StartDate", OleDb.OleDbType.Date).Value = fldStartDate.Value.Date
-            OleDb_Cmd1.Parameters.Add("@EndDate", OleDb.OleDbType.Date).Value = fldEndDate.Value
+            OleDb_Cmd1.Parameters.Add("@EndDate", OleDb.OleDbType.Date).Value = fldEndDate.Value.Date.AddDays(1)
             OleDb_Dr = OleDb_Cmd1.ExecuteReader()
             Do While OleDb_Dr.Read()
                 Debit = Convert.ToDouble(OleDb_Dr.Item(5).ToString)
