@@ -169,6 +169,8 @@ Public Class editinvoiceForm
                     Loop
                 Else
                     MsgBox("Invoice No. " & fldInvoiceNo.Text & " doesn't exists!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Ixrodor - Point of Sale")
+                    ' The amounts of an invoice shown before are not kept under this number.
+                    ClearFields()
                 End If
                 rdr.Close()
                 cn.Close()
