@@ -123,7 +123,7 @@ Public Class editinvoiceForm
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Ixrodor - Point of Sale")
         End Try
 
     End Sub
