@@ -56,6 +56,8 @@ Public Class ReportViewerCredit
         dgvSales.Columns(2).DefaultCellStyle.Padding = New Padding(5, 5, 5, 5)
         dgvSales.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
         dgvSales.Columns(3).DefaultCellStyle.Padding = New Padding(5, 5, 5, 5)
+        ' The invoice views bind Discount to column 5, which the sales views hide.
+        dgvSales.Columns(5).Visible = True
 
         For intCol As Integer = 1 To 3
             dgvSales.Columns(intCol).HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleLeft
