@@ -99,8 +99,9 @@ Public Class ReportViewerExpenses
     End Sub
 
     Private Sub dgvExpenses_CellFormatting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvExpenses.CellFormatting
-        ' Row 0 has no row above it, so it always shows its value.
-        If (e.RowIndex = 0) Then Return
+        ' Header cells use row or column -1, and row 0 has no row above it, so it always shows its
+        ' value.
+        If e.RowIndex < 1 OrElse e.ColumnIndex < 0 Then Return
         If IsRepeatedCellValue(e.RowIndex, e.ColumnIndex) Then
             ' Only the displayed text is blanked, so the total still sums every row. This applies
             ' to every column, including Amount.

@@ -183,8 +183,8 @@ Public Class ReportViewerProfitLoss
     End Sub
 
     Private Sub dgvProfitLoss_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvProfitLoss.CellFormatting
-        ' Row 0 has no row above it, and IsRepeatedCellValue would read row -1.
-        If e.RowIndex = 0 Then                  'avoids the first row
+        ' Header cells use row or column -1, and row 0 has no row above it to compare with.
+        If (e.RowIndex < 1) OrElse (e.ColumnIndex < 0) Then                     'avoids the first row
             Return
         End If
 

@@ -140,10 +140,10 @@ Public Class ReportViewerStock
         DeleteFile()
     End Sub
     Private Sub dgvInventory_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvInventory.CellFormatting
-        ' Row 0 has no row above to compare with. Only Product, Manufacturer and Model (columns 0
-        ' to 2) are blanked when equal to the row above, which makes adjacent duplicates look
-        ' merged.
-        If e.RowIndex = 0 Then
+        ' The header row (-1) and row 0 have no row above to compare with. Only Product,
+        ' Manufacturer and Model (columns 0 to 2) are blanked when equal to the row above, which
+        ' makes adjacent duplicates look merged.
+        If e.RowIndex < 1 Then
         ElseIf e.ColumnIndex = 0 Or e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
             If Me.IsRepeatedCellValue(e.RowIndex, e.ColumnIndex) Then
                 e.Value = String.Empty

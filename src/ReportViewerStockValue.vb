@@ -196,8 +196,8 @@ Public Class ReportViewerStockValue
 #Region "Datagridview"
     Private Sub dgvInventory_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvInventory.CellFormatting
 
-        ' Row 0 has no row above it to compare with.
-        If e.RowIndex = 0 Then
+        ' The header row (-1) and row 0 have no row above them to compare with.
+        If e.RowIndex < 1 Then
             Return
         End If
 
