@@ -64,11 +64,13 @@ Public Class ReportTests
         End Try
     End Sub
 
-    ' A party's ledger between two dates starts from the balance of its entries before the first date.
+    ' A party's ledger between two dates starts from the balance of its entries before the first date. Its last
+    ' date, picked at any hour, takes that whole day and nothing of the day after.
     <Fact>
     Sub PartyLedgerOpensWithTheBalanceBeforeItsFirstDate()
         SalesAndPurchases()
         Sql("INSERT INTO VendorInfo (CID, CompanyName) VALUES (1001, 'Acme Supply')")
+        Sql("INSERT INTO Customers (CustomerID, Name) VALUES (2001, 'Bilal Traders')")
         Dim viewer As New RalviNex.ReportViewerLedger()
         viewer.Show()
         Try
@@ -79,6 +81,15 @@ Public Class ReportTests
             CType(Member(viewer, "btnShowLedger"), Button).PerformClick()
             Assert.Equal(2000.0, Sql("SELECT Balance FROM TempLedger WHERE Narration = 'Opening Balance'"))
             Assert.Equal(1500.0, Sql("SELECT Balance FROM TempLedger WHERE Narration = 'Paid'"))
+
+            CType(Member(viewer, "fldEndDate"), DateTimePicker).Value = New Date(2026, 3, 2, 9, 0, 0)
+            CType(Member(viewer, "btnShowLedger"), Button).PerformClick()
+            Assert.Equal(1500.0, Sql("SELECT Balance FROM TempLedger WHERE Narration = 'Paid'"))    ' paid at 10:00
+            CType(Member(viewer, "rbtnSaleLedger"), RadioButton).Checked = True
+            CType(Member(viewer, "ComboBox1"), ComboBox).SelectedValue = 2001
+            CType(Member(viewer, "fldEndDate"), DateTimePicker).Value = New Date(2026, 3, 4, 12, 0, 0)
+            CType(Member(viewer, "btnShowLedger"), Button).PerformClick()
+            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM TempSaleLedger"))     ' the opening balance; invoice 1 is of 5 March
         Finally
             viewer.Dispose()
         End Try
@@ -149,7 +160,8 @@ Public Class ReportTests
         Next
     End Sub
 
-    ' The credit report takes registered customers only: March's invoice list, then March's totals by day.
+    ' The credit report takes registered customers only: March's invoice list, then March's totals by day, then
+    ' the list again with its Discount column.
     <Fact>
     Sub CreditViewerShowsRegisteredCustomersMonth()
         SalesAndPurchases()
@@ -166,6 +178,9 @@ Public Class ReportTests
             Assert.Equal(1, grid.RowCount)
             Assert.Equal("05", grid.Rows(0).Cells(0).Value)
             Assert.Equal(600.0, Convert.ToDouble(grid.Rows(0).Cells(4).Value))
+
+            CType(Member(viewer, "rbtnInvoice"), RadioButton).Checked = True
+            Assert.True(grid.Columns(5).Visible)                ' Discount again
         Finally
             viewer.Dispose()
         End Try

@@ -105,6 +105,39 @@ Public Class SalesTests
         Assert.Equal(5.0, Sql("SELECT Balance FROM SaleInvoice WHERE InvoiceID = 1"))
     End Sub
 
+    ' Keyboard orders of 4, 1 and 3. Seven sold take 4, 1 and 2, leaving 1; a save that the database stops
+    ' midway leaves nothing behind.
+    <Fact>
+    Sub SaleTakesStockFromThreeOrdersOrNothingAtAll()
+        Stock()
+        Sql("INSERT INTO Orders (OrderID, ProductID, PurchaseDate, PurchasePrice, Quantity, OriginalQty) VALUES (5, 3, '2025-01-11 10:00:00', 9, 1, 1), (6, 3, '2025-01-12 10:00:00', 9, 3, 3)")
+        Sql("CREATE TRIGGER NoLines BEFORE INSERT ON BridgeProductInvoice BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+        Dim messages = DismissMessages()
+        Dim f = OpenInvoiceForm()
+        For Each stopped In {True, False}
+            If Not stopped Then Sql("DROP TRIGGER NoLines")
+            CType(Field(f, "fldCustomerName"), ComboBox).Text = "Walk In"
+            For i = 1 To 7
+                Scan(f, "333")
+            Next
+            f.DataGridView1.Rows(0).Cells(7).Value = "10"
+            PricesTyped(f)
+            CType(Field(f, "btnUpdatePrice"), Button).PerformClick()
+            CType(Field(f, "fldCashReceived"), TextBox).Text = "70"
+            CType(Field(f, "btnSave"), Button).PerformClick()
+            If stopped Then
+                GC.Collect()            ' the failed save leaves its connection open
+                GC.WaitForPendingFinalizers()
+                Assert.Contains("disk full", messages.Last())
+                Assert.Equal(0L, Sql("SELECT COUNT(*) FROM SaleInvoice"))
+                Assert.Equal(4L, Sql("SELECT Quantity FROM Orders WHERE OrderID = 4"))
+            End If
+        Next
+        f.Dispose()
+        Assert.Equal("0|0|1", String.Join("|", {4, 5, 6}.Select(Function(id) Sql("SELECT Quantity FROM Orders WHERE OrderID = ?", id).ToString)))
+        Assert.Equal("4|1|2", String.Join("|", {4, 5, 6}.Select(Function(id) Sql("SELECT Quantity FROM BridgeProductInvoice WHERE OrderID = ?", id).ToString)))
+    End Sub
+
     <Fact>
     Sub ScannedSerialIsSoldAndItsOrderRecounted()
         Stock()
@@ -264,6 +297,27 @@ Public Class SalesTests
         e.Dispose()
         Assert.Equal(50000.0, Sql("SELECT CashReceived FROM SaleInvoice WHERE InvoiceID = 1"))
         Assert.Equal(83000.0, Sql("SELECT Balance FROM SaleInvoice WHERE InvoiceID = 1"))
+    End Sub
+
+    ' A number with no invoice keeps none of the amounts shown before it, and a save that the database
+    ' refuses is reported.
+    <Fact>
+    Sub EditFormShowsNoOldAmountsAndReportsAFailedSave()
+        Dim messages = DismissMessages()
+        Dim e = EditCreditInvoice()
+        CType(Field(e, "fldInvoiceNo"), TextBox).Text = "7"
+        CType(Field(e, "displayButton"), Button).PerformClick()
+        Assert.Equal("", CType(Field(e, "fldCustomerName"), TextBox).Text)
+        Assert.Equal("0.00", CType(Field(e, "fldBalance"), TextBox).Text)
+
+        CType(Field(e, "fldInvoiceNo"), TextBox).Text = "1"
+        CType(Field(e, "displayButton"), Button).PerformClick()
+        Sql("CREATE TRIGGER NoSave BEFORE UPDATE ON SaleInvoice BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+        CType(Field(e, "fldCashReceived"), TextBox).Text = "50000"
+        messages.Clear()
+        CType(Field(e, "btnSave"), Button).PerformClick()
+        e.Dispose()
+        Assert.Contains("disk full", Assert.Single(messages))
     End Sub
 
     ' Removing one serial takes its price off the total once, the discount stays, and the next save keeps that total.
